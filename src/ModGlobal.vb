@@ -63,6 +63,12 @@ Module ModGlobal
     Public listaClientesXNombre() As wsFidelidad.clsCliente
     Public zona As Integer
     Public Variable As Integer
+    ''' <summary>
+    ''' The two hosts, with their port where it isn't 80, that ValidaServicio and
+    ''' ValidaServicioLanbeto try in order. The environment variable SIO8FIDELIDAD_SERVIDORES, with
+    ''' hosts separated by commas, takes their place.
+    ''' </summary>
+    Public Servidores() As String = Split(If(Environment.GetEnvironmentVariable("SIO8FIDELIDAD_SERVIDORES"), "172.20.2.7,172.20.2.44"), ",")
 
     ''' <summary>
     ''' Sets TienePuerto as a side effect and returns the reader status image. The off image is the
@@ -89,11 +95,11 @@ Module ModGlobal
     ''' </summary>
     Public Sub ValidaServicio()
         Try
-            ws.Url = "http://172.20.2.7/FidelidadServices/wsFidelidad.asmx"
+            ws.Url = "http://" & Servidores(0) & "/FidelidadServices/wsFidelidad.asmx"
             ws.EstaActivo()
         Catch ex As Exception
             Try
-                ws.Url = "http://172.20.2.44/FidelidadServices/wsFidelidad.asmx"
+                ws.Url = "http://" & Servidores(1) & "/FidelidadServices/wsFidelidad.asmx"
                 ws.EstaActivo()
             Catch ex2 As Exception
                 Throw New Exception("No se pudo conectar con el servicio web Facturacion")
@@ -107,11 +113,11 @@ Module ModGlobal
 
     Public Sub ValidaServicioLanbeto()
         Try
-            ws.Url = "http://172.20.2.7/wsLanbeto/wsLanbeto.asmx"
+            ws.Url = "http://" & Servidores(0) & "/wsLanbeto/wsLanbeto.asmx"
             ws.EstaActivo()
         Catch ex As Exception
             Try
-                ws.Url = "http://172.20.2.44/wsLanbeto/wsLanbeto.asmx"
+                ws.Url = "http://" & Servidores(1) & "/wsLanbeto/wsLanbeto.asmx"
                 ws.EstaActivo()
             Catch ex2 As Exception
                 Throw New Exception("No se pudo conectar con el servicio web Lanbeto")

@@ -366,11 +366,22 @@ Public Class frmFidelidad
         End Select
     End Sub
 #End Region
+    Public Sub EstadoInicio1()
+        QuitarBotones()
+        AgregarBoton("Cancelar", My.Resources.close, Nothing)
+        Saldo.Inicio()
+    End Sub
     Public Sub EstadoInicio2()
         QuitarBotones()
         AgregarBoton("Consultar", My.Resources.zoom__2_, Nothing)
         AgregarBoton("Nuevo", My.Resources.document, Nothing)
         Canjes.Inicio()
+    End Sub
+    Public Sub EstadoInicio3()
+        QuitarBotones()
+        AgregarBoton("Guardar", My.Resources.save__2_, Nothing)
+        AgregarBoton("Cancelar", My.Resources.close, Nothing)
+        NuevoCanje.Inicio()
     End Sub
     Public Sub EstadoInicio4()
         QuitarBotones()

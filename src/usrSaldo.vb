@@ -66,9 +66,9 @@ Public Class usrSaldo
             SetText(Con.strZona, lblZona)
 
         Catch ex As Exception
-            ' Any failure, not found or service error, shows the same result; txtNombre keeps its
-            ' previous text.
+            ' Any failure, not found or service error, shows the same result.
             SetText("No Existe el Cliente", lblNombre)
+            SetText("No Existe el Cliente", txtNombre)
             SetText("0 ptos", lblPuntos)
             SetText("", lblZona)
             ZonaCliente = ""

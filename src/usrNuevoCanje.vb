@@ -1,0 +1,12 @@
+Public Class usrNuevoCanje
+    Inherits UserControl
+
+    Event Mensaje(ByVal Texto As String)
+    Event Imprime(ByVal Datos As DataTable, ByVal RutaReporte As String)
+
+    Public Sub Inicio()
+    End Sub
+
+    Public Sub GuardarCanje(ByVal Usuario As String)
+    End Sub
+End Class
