@@ -237,6 +237,7 @@ Public Class frmFidelidad
             If Permiso1 = True Then
                 AgregarOpcion(Saldo, True, "", My.Resources.animation1, My.Resources.animation, True)
                 AddHandler Saldo.Imprime, AddressOf Imprime
+                AddHandler RS232.DatoRecibido, AddressOf Saldo.RS232_DatoRecibido
             Else
                 ' Without the permission, the option is still added, with no images, so it keeps
                 ' its place in the index order.

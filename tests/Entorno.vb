@@ -23,6 +23,7 @@ Public MustInherit Class Entorno
         Libre.Stop()
         Servidor = New ServicioFidelidad.Servidor(New ServicioFidelidad.Servicio(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Datos.xml")), Puerto)
         Servidores = {"127.0.0.1:" & Puerto, "127.0.0.1:" & Puerto}
+        RS232 = New usr232
         Permiso1 = False : Permiso2 = False : Permiso3 = False : Permiso4 = False : Permiso5 = False
         Permiso6 = False : Permiso7 = False : Permiso8 = False : Permiso9 = False
         GuardarConfiguracion(Path.Combine(Application.StartupPath, "cfgSIO8Fidelidad.xml"), New Configuracion With {.Paths = New clsPaths With {.PathReportes = Reportes}})
@@ -44,13 +45,39 @@ Public MustInherit Class Entorno
     ''' Presses a key on the control as the keyboard would: its KeyDown, then for Enter its KeyPress.
     ''' </summary>
     Protected Shared Sub Tecla(ByVal Destino As Control, ByVal Tecla As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Destino, {New KeyEventArgs(Tecla)})
+        Llama(Destino, "OnKeyDown", New KeyEventArgs(Tecla))
+        If Tecla = Keys.Enter Then Llama(Destino, "OnKeyPress", New KeyPressEventArgs(vbCr))
+    End Sub
+
+    Protected Shared Sub Escribe(ByVal Destino As Control, ByVal Texto As String)
+        For Each Letra As Char In Texto
+            Llama(Destino, "OnKeyPress", New KeyPressEventArgs(Letra))
+        Next
+    End Sub
+
+    Protected Shared Sub Clic(ByVal Destino As Control)
+        Llama(Destino, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Private Shared Sub Llama(ByVal Destino As Control, ByVal Metodo As String, ByVal Argumento As EventArgs)
+        GetType(Control).GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Destino, {Argumento})
         Application.DoEvents()
     End Sub
 
-    Protected Shared Sub Clic(ByVal Boton As Button)
-        Boton.PerformClick()
-        Application.DoEvents()
+    ''' <summary>
+    ''' Runs Abrir, which shows a modal dialog, and drives that dialog with Usar once it is up.
+    ''' </summary>
+    Protected Shared Sub ConDialogo(Of T As Form)(ByVal Abrir As Action, ByVal Usar As Action(Of T))
+        Dim Reloj As New Timer With {.Interval = 50}
+        AddHandler Reloj.Tick, Sub()
+                                   Dim Dialogo As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
+                                   If Dialogo Is Nothing Then Exit Sub
+                                   Reloj.Stop()
+                                   Usar(Dialogo)
+                               End Sub
+        Reloj.Start()
+        Abrir()
+        Reloj.Dispose()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
