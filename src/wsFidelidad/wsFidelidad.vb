@@ -104,6 +104,16 @@ Namespace wsFidelidad
             Return CType(Me.Invoke("ListaTransacciones", New Object() {Tarjeta, TarjetaFinal, FechaInicial, FechaFinal})(0), clsTransacciones())
         End Function
 
+        <SoapDocumentMethodAttribute(NS & "/ObtenerTiposCanje", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function ObtenerTiposCanje(ByVal Producto As Integer) As clsTiposCanje()
+            Return CType(Me.Invoke("ObtenerTiposCanje", New Object() {Producto})(0), clsTiposCanje())
+        End Function
+
+        <SoapDocumentMethodAttribute(NS & "/InsertaCanje", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function InsertaCanje(ByVal Canje As clsCanje) As Integer
+            Return CType(Me.Invoke("InsertaCanje", New Object() {Canje})(0), Integer)
+        End Function
+
         <SoapDocumentMethodAttribute(NS & "/ReporteCanje", RequestNamespace:=NS, ResponseNamespace:=NS)> _
         Public Function ReporteCanje(ByVal Canje As Integer) As clsCanje()
             Return CType(Me.Invoke("ReporteCanje", New Object() {Canje})(0), clsCanje())

@@ -10,6 +10,21 @@ Public Class Datos
     Public Empresas As New List(Of clsEmpresa)
     Public Clientes As New List(Of clsCliente)
     Public Transacciones As New List(Of clsTransacciones)
+    Public Almacenes As New List(Of clsAlmacen)
+    Public Productos As New List(Of clsProducto)
+    Public TiposCanje As New List(Of TipoCanje)
+    Public Canjes As New List(Of clsCanje)
+End Class
+
+''' <summary>
+''' One way to redeem a product: its points, and the pesos paid on top.
+''' </summary>
+<XmlType([Namespace]:=Servidor.NS)> _
+Public Class TipoCanje
+    Public Producto As Integer
+    Public TipoCanje As Integer
+    Public Puntos As Integer
+    Public Pesos As Decimal
 End Class
 
 Public Class Servicio
@@ -71,6 +86,70 @@ Public Class Servicio
     ''' </summary>
     Public Function FormatoLectura(ByVal Lectura As String) As String
         Return If(Lectura, "").Trim().TrimStart(";"c, "%"c).Split("="c, "?"c)(0)
+    End Function
+
+    Public Function ObtenerEmpresas(ByVal Usuario As Integer) As clsEmpresa()
+        Return D.Empresas.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Zona 0 gives the warehouses of every zone.
+    ''' </summary>
+    Public Function ObtenerAlmacenes(ByVal Zona As Integer, ByVal Usuario As Integer) As clsAlmacen()
+        Return D.Almacenes.Where(Function(a) Zona = 0 OrElse a.Zona = Zona).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Zona 0 gives every zone, Producto 0 every product.
+    ''' </summary>
+    Public Function ObtenerProductosV2(ByVal Zona As Integer, ByVal Producto As Integer) As clsProducto()
+        Return D.Productos.Where(Function(p) (Zona = 0 OrElse p.Zona = Zona) AndAlso (Producto = 0 OrElse p.Producto = Producto)).ToArray()
+    End Function
+
+    Public Function ObtenerTiposCanje(ByVal Producto As Integer) As clsTiposCanje()
+        Return D.TiposCanje.Where(Function(t) t.Producto = Producto).Select(Function(t) New clsTiposCanje With {.TipoCanje = t.TipoCanje, .Puntos = t.Puntos, .Pesos = t.Pesos}).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Records the redemption under the next folio and takes its points off the card. An unknown
+    ''' card or product, or points beyond the balance, are refused and nothing is recorded.
+    ''' </summary>
+    Public Function InsertaCanje(ByVal Canje As clsCanje) As Integer
+        Dim Cliente As clsCliente = ObtenerCliente(Canje.Tarjeta, 0)
+        If Not D.Productos.Any(Function(p) p.Producto = Canje.Producto) Then Throw New ArgumentException("No Existe el Producto")
+        If Canje.Puntos > Cliente.Saldo Then Throw New ArgumentException("Saldo insuficiente: la tarjeta tiene " & Cliente.Saldo & " ptos")
+        Canje.Canje = D.Canjes.Select(Function(c) c.Canje).DefaultIfEmpty().Max() + 1
+        Canje.Cliente = Cliente.Tarjeta
+        Canje.Fecha = Now
+        Canje.Status = True
+        Cliente.Saldo -= Canje.Puntos
+        D.Canjes.Add(Canje)
+        Return Canje.Canje
+    End Function
+
+    ''' <summary>
+    ''' Zona (the customer's), Almacen and Tarjeta 0 and an empty name match every redemption.
+    ''' </summary>
+    Public Function ObtenerCanjes(ByVal Zona As Integer, ByVal Almacen As Integer, ByVal Tarjeta As Integer, ByVal Nombre As String, ByVal FechaInicial As Date, ByVal FechaFinal As Date) As clsCanje()
+        Return D.Canjes.Select(AddressOf ConCliente).Where(Function(c) (Zona = 0 OrElse c.Zona = Zona) AndAlso (Almacen = 0 OrElse c.Almacen = Almacen) AndAlso (Tarjeta = 0 OrElse c.Tarjeta = Tarjeta) AndAlso c.Nombre.IndexOf(If(Nombre, ""), StringComparison.OrdinalIgnoreCase) >= 0 AndAlso c.Fecha.Date >= FechaInicial.Date AndAlso c.Fecha.Date <= FechaFinal.Date).ToArray()
+    End Function
+
+    Public Function ReporteCanje(ByVal Canje As Integer) As clsCanje()
+        Return D.Canjes.Where(Function(c) c.Canje = Canje).Select(AddressOf ConCliente).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' A redemption carries its customer's data as it is now.
+    ''' </summary>
+    Private Function ConCliente(ByVal Canje As clsCanje) As clsCanje
+        Dim C As clsCliente = D.Clientes.First(Function(x) x.Tarjeta = Canje.Tarjeta)
+        With Canje
+            .Nombre = C.Nombre : .RFC = C.RFC : .Calle = C.Calle : .Colonia = C.Colonia : .Ciudad = C.Ciudad
+            .CP = C.CodigoPostal : .Telefono1 = C.Telefono1 : .Telefono2 = C.Telefono2 : .Correo = C.Correo
+            .Alta = C.FechaAlta : .Modificacion = C.FechaModificacion : .Zona = C.Zona : .Activa = C.Activa
+            .Campaña = C.Campaña : .TipoCliente = C.TipoCliente : .EnviaCorreo = C.EnviaCorreo
+        End With
+        Return Canje
     End Function
 
     Private Function ConZona(ByVal Cliente As clsCliente) As clsCliente
