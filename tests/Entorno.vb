@@ -59,8 +59,8 @@ Public MustInherit Class Entorno
         Llama(Destino, "OnClick", EventArgs.Empty)
     End Sub
 
-    Private Shared Sub Llama(ByVal Destino As Control, ByVal Metodo As String, ByVal Argumento As EventArgs)
-        GetType(Control).GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Destino, {Argumento})
+    Protected Shared Sub Llama(ByVal Destino As Control, ByVal Metodo As String, ByVal Argumento As EventArgs)
+        Destino.GetType().GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Destino, {Argumento})
         Application.DoEvents()
     End Sub
 

@@ -776,6 +776,7 @@ Namespace wsFidelidad
     Partial Public Class clsCiudad
         Public Property ID() As Integer
         Public Property Nombre() As String
+        Public Property Estado() As Integer
     End Class
 
     <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://Galnodor.com.mx/Fidelidad")> _

@@ -54,6 +54,16 @@ Namespace wsFidelidad
             Return CType(Me.Invoke("ListaCiudades", New Object() {Estado})(0), clsCiudad())
         End Function
 
+        <SoapDocumentMethodAttribute(NS & "/DatosCiudad", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function DatosCiudad(ByVal Ciudad As Integer) As clsCiudad
+            Return CType(Me.Invoke("DatosCiudad", New Object() {Ciudad})(0), clsCiudad)
+        End Function
+
+        <SoapDocumentMethodAttribute(NS & "/EditaCliente", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function EditaCliente(ByVal Cliente As clsCliente) As clsRespuesta
+            Return CType(Me.Invoke("EditaCliente", New Object() {Cliente})(0), clsRespuesta)
+        End Function
+
         <SoapDocumentMethodAttribute(NS & "/ObtenerCanjes", RequestNamespace:=NS, ResponseNamespace:=NS)> _
         Public Function ObtenerCanjes(ByVal Zona As Integer, ByVal Almacen As Integer, ByVal Tarjeta As Integer, ByVal Nombre As String, ByVal FechaInicial As Date, ByVal FechaFinal As Date) As clsCanje()
             Return CType(Me.Invoke("ObtenerCanjes", New Object() {Zona, Almacen, Tarjeta, Nombre, FechaInicial, FechaFinal})(0), clsCanje())

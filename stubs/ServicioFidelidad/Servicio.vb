@@ -14,6 +14,8 @@ Public Class Datos
     Public Productos As New List(Of clsProducto)
     Public TiposCanje As New List(Of TipoCanje)
     Public Canjes As New List(Of clsCanje)
+    Public Estados As New List(Of clsEstado)
+    Public Ciudades As New List(Of clsCiudad)
 End Class
 
 ''' <summary>
@@ -86,6 +88,44 @@ Public Class Servicio
     ''' </summary>
     Public Function FormatoLectura(ByVal Lectura As String) As String
         Return If(Lectura, "").Trim().TrimStart(";"c, "%"c).Split("="c, "?"c)(0)
+    End Function
+
+    ''' <summary>
+    ''' Zona and Tarjeta 0 and an empty name match every customer; a De of 1900 leaves the dates
+    ''' out, else the customer's FechaAlta falls between De and A.
+    ''' </summary>
+    Public Function ListaClientes(ByVal Zona As Integer, ByVal Tarjeta As Integer, ByVal Nombre As String, ByVal De As Date, ByVal A As Date) As clsCliente()
+        Return D.Clientes.Where(Function(c) (Zona = 0 OrElse c.Zona = Zona) AndAlso (Tarjeta = 0 OrElse c.Tarjeta = Tarjeta) AndAlso c.Nombre.IndexOf(If(Nombre, ""), StringComparison.OrdinalIgnoreCase) >= 0 AndAlso (De.Year = 1900 OrElse (c.FechaAlta.Date >= De.Date AndAlso c.FechaAlta.Date <= A.Date))).Select(AddressOf ConZona).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Saves the customer's own data; its card, zone, balance and dates stay the service's. A
+    ''' card that isn't there, an empty name or a city that isn't there is refused, and nothing
+    ''' changes.
+    ''' </summary>
+    Public Function EditaCliente(ByVal Cliente As clsCliente) As clsRespuesta
+        Dim Guardado As clsCliente = D.Clientes.FirstOrDefault(Function(c) c.Tarjeta = Cliente.Tarjeta)
+        Dim Falta As String = If(Guardado Is Nothing, "No Existe el Cliente", If(String.IsNullOrWhiteSpace(Cliente.Nombre), "El nombre es obligatorio", If(D.Ciudades.Any(Function(c) c.ID = Cliente.Ciudad), Nothing, "No Existe la Ciudad")))
+        If Falta IsNot Nothing Then Return New clsRespuesta With {.Valor = False, .Mensaje = Falta}
+        With Guardado
+            .Nombre = Cliente.Nombre : .RFC = If(Cliente.RFC, "") : .Calle = If(Cliente.Calle, "") : .Colonia = If(Cliente.Colonia, "")
+            .Ciudad = Cliente.Ciudad : .CodigoPostal = If(Cliente.CodigoPostal, "") : .Telefono1 = If(Cliente.Telefono1, "")
+            .Telefono2 = If(Cliente.Telefono2, "") : .Correo = If(Cliente.Correo, "") : .Activa = Cliente.Activa
+            .EnviaCorreo = Cliente.EnviaCorreo : .FechaModificacion = Now
+        End With
+        Return New clsRespuesta With {.Valor = True, .Mensaje = "Cliente " & Cliente.Tarjeta & " actualizado"}
+    End Function
+
+    Public Function ListaEstados() As clsEstado()
+        Return D.Estados.ToArray()
+    End Function
+
+    Public Function ListaCiudades(ByVal Estado As Integer) As clsCiudad()
+        Return D.Ciudades.Where(Function(c) c.Estado = Estado).ToArray()
+    End Function
+
+    Public Function DatosCiudad(ByVal Ciudad As Integer) As clsCiudad
+        Return D.Ciudades.First(Function(c) c.ID = Ciudad)
     End Function
 
     Public Function ObtenerEmpresas(ByVal Usuario As Integer) As clsEmpresa()
