@@ -57,7 +57,7 @@ Public Class Servicio
     ''' Zona 0 looks in every zone.
     ''' </summary>
     Public Function ObtenerCliente(ByVal Tarjeta As Integer, ByVal Zona As Integer) As clsCliente
-        Dim Cliente As clsCliente = D.Clientes.FirstOrDefault(Function(c) c.Tarjeta = Tarjeta AndAlso (Zona = 0 OrElse c.Zona = Zona))
+        Dim Cliente As clsCliente = D.Clientes.FirstOrDefault(Function(c) c.Tarjeta = Tarjeta AndAlso Coincide(Zona, c.Zona))
         If Cliente Is Nothing Then Throw New ArgumentException("No Existe el Cliente")
         Return ConZona(Cliente)
     End Function
@@ -66,7 +66,7 @@ Public Class Servicio
     ''' Customers whose name holds the text, in any case.
     ''' </summary>
     Public Function ObtenerClienteXNombre(ByVal Nombre As String) As clsCliente()
-        Return D.Clientes.Where(Function(c) c.Nombre.IndexOf(If(Nombre, ""), StringComparison.OrdinalIgnoreCase) >= 0).Select(AddressOf ConZona).ToArray()
+        Return D.Clientes.Where(Function(c) Contiene(c.Nombre, Nombre)).Select(AddressOf ConZona).ToArray()
     End Function
 
     ''' <summary>
@@ -75,7 +75,7 @@ Public Class Servicio
     Public Function ListaTransacciones(ByVal Tarjeta As String, ByVal TarjetaFinal As String, ByVal FechaInicial As Date, ByVal FechaFinal As Date) As clsTransacciones()
         Dim De, A As Long
         If Not Long.TryParse(Tarjeta, De) OrElse Not Long.TryParse(TarjetaFinal, A) Then Return {}
-        Dim Lista = D.Transacciones.Where(Function(t) CLng(t.Nocliente) >= De AndAlso CLng(t.Nocliente) <= A AndAlso t.FECHA.Date >= FechaInicial.Date AndAlso t.FECHA.Date <= FechaFinal.Date).ToArray()
+        Dim Lista = D.Transacciones.Where(Function(t) CLng(t.Nocliente) >= De AndAlso CLng(t.Nocliente) <= A AndAlso Entre(t.FECHA, FechaInicial, FechaFinal)).ToArray()
         For Each T As clsTransacciones In Lista
             T.NomCompleto = D.Clientes.First(Function(c) c.Tarjeta = CInt(T.Nocliente)).Nombre
         Next
@@ -95,7 +95,7 @@ Public Class Servicio
     ''' out, else the customer's FechaAlta falls between De and A.
     ''' </summary>
     Public Function ListaClientes(ByVal Zona As Integer, ByVal Tarjeta As Integer, ByVal Nombre As String, ByVal De As Date, ByVal A As Date) As clsCliente()
-        Return D.Clientes.Where(Function(c) (Zona = 0 OrElse c.Zona = Zona) AndAlso (Tarjeta = 0 OrElse c.Tarjeta = Tarjeta) AndAlso c.Nombre.IndexOf(If(Nombre, ""), StringComparison.OrdinalIgnoreCase) >= 0 AndAlso (De.Year = 1900 OrElse (c.FechaAlta.Date >= De.Date AndAlso c.FechaAlta.Date <= A.Date))).Select(AddressOf ConZona).ToArray()
+        Return D.Clientes.Where(Function(c) Coincide(Zona, c.Zona) AndAlso Coincide(Tarjeta, c.Tarjeta) AndAlso Contiene(c.Nombre, Nombre) AndAlso (De.Year = 1900 OrElse Entre(c.FechaAlta, De, A))).Select(AddressOf ConZona).ToArray()
     End Function
 
     ''' <summary>
@@ -136,14 +136,14 @@ Public Class Servicio
     ''' Zona 0 gives the warehouses of every zone.
     ''' </summary>
     Public Function ObtenerAlmacenes(ByVal Zona As Integer, ByVal Usuario As Integer) As clsAlmacen()
-        Return D.Almacenes.Where(Function(a) Zona = 0 OrElse a.Zona = Zona).ToArray()
+        Return D.Almacenes.Where(Function(a) Coincide(Zona, a.Zona)).ToArray()
     End Function
 
     ''' <summary>
     ''' Zona 0 gives every zone, Producto 0 every product.
     ''' </summary>
     Public Function ObtenerProductosV2(ByVal Zona As Integer, ByVal Producto As Integer) As clsProducto()
-        Return D.Productos.Where(Function(p) (Zona = 0 OrElse p.Zona = Zona) AndAlso (Producto = 0 OrElse p.Producto = Producto)).ToArray()
+        Return D.Productos.Where(Function(p) Coincide(Zona, p.Zona) AndAlso Coincide(Producto, p.Producto)).ToArray()
     End Function
 
     Public Function ObtenerTiposCanje(ByVal Producto As Integer) As clsTiposCanje()
@@ -171,7 +171,7 @@ Public Class Servicio
     ''' Zona (the customer's), Almacen and Tarjeta 0 and an empty name match every redemption.
     ''' </summary>
     Public Function ObtenerCanjes(ByVal Zona As Integer, ByVal Almacen As Integer, ByVal Tarjeta As Integer, ByVal Nombre As String, ByVal FechaInicial As Date, ByVal FechaFinal As Date) As clsCanje()
-        Return D.Canjes.Select(AddressOf ConCliente).Where(Function(c) (Zona = 0 OrElse c.Zona = Zona) AndAlso (Almacen = 0 OrElse c.Almacen = Almacen) AndAlso (Tarjeta = 0 OrElse c.Tarjeta = Tarjeta) AndAlso c.Nombre.IndexOf(If(Nombre, ""), StringComparison.OrdinalIgnoreCase) >= 0 AndAlso c.Fecha.Date >= FechaInicial.Date AndAlso c.Fecha.Date <= FechaFinal.Date).ToArray()
+        Return D.Canjes.Select(AddressOf ConCliente).Where(Function(c) Coincide(Zona, c.Zona) AndAlso Coincide(Almacen, c.Almacen) AndAlso Coincide(Tarjeta, c.Tarjeta) AndAlso Contiene(c.Nombre, Nombre) AndAlso Entre(c.Fecha, FechaInicial, FechaFinal)).ToArray()
     End Function
 
     Public Function ReporteCanje(ByVal Canje As Integer) As clsCanje()
@@ -190,6 +190,27 @@ Public Class Servicio
             .Campaña = C.Campaña : .TipoCliente = C.TipoCliente : .EnviaCorreo = C.EnviaCorreo
         End With
         Return Canje
+    End Function
+
+    ''' <summary>
+    ''' A filter of 0 matches every value.
+    ''' </summary>
+    Private Shared Function Coincide(ByVal Filtro As Integer, ByVal Valor As Integer) As Boolean
+        Return Filtro = 0 OrElse Valor = Filtro
+    End Function
+
+    ''' <summary>
+    ''' The text holds the part, in any case; an empty part matches every text.
+    ''' </summary>
+    Private Shared Function Contiene(ByVal Texto As String, ByVal Parte As String) As Boolean
+        Return Texto.IndexOf(If(Parte, ""), StringComparison.OrdinalIgnoreCase) >= 0
+    End Function
+
+    ''' <summary>
+    ''' The day of the date falls between the days of De and A, both included.
+    ''' </summary>
+    Private Shared Function Entre(ByVal Fecha As Date, ByVal De As Date, ByVal A As Date) As Boolean
+        Return Fecha.Date >= De.Date AndAlso Fecha.Date <= A.Date
     End Function
 
     Private Function ConZona(ByVal Cliente As clsCliente) As clsCliente
