@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Lookup dialog. What it looks up depends on formulario_origen, set by the caller before it is
 ''' created: "NombreCliente" picks a customer by name, "DetalleTransacciones" lists the
-''' transactions of NumeroTarjeta and prints them.
+''' transactions of NumeroTarjeta and prints them, "Proveedores" picks an active supplier.
 ''' </summary>
 Public Class frmCatalogo
 
@@ -22,6 +22,13 @@ Public Class frmCatalogo
                 cmdAceptar.Visible = False
                 dtpDe.Value = Today.AddYears(-1)
                 Buscar()
+            Case "Proveedores"
+                Text = "Proveedores"
+                intProveedor = 0
+                dtpDe.Visible = False
+                dtpA.Visible = False
+                cmdImprimir.Visible = False
+                Buscar()
         End Select
     End Sub
 
@@ -33,6 +40,10 @@ Public Class frmCatalogo
             Case "DetalleTransacciones"
                 BuscarTransacciones(NumeroTarjeta, NumeroTarjeta, dtpDe.Value.Date, dtpA.Value.Date)
                 dgvDatos.DataSource = dtTransacciones
+            Case "Proveedores"
+                ' Suppliers of every zone whose name holds the text.
+                BuscaProveedores(0, txtBuscar.Text, "")
+                dgvDatos.DataSource = dtProveedores
         End Select
     End Sub
 
@@ -46,6 +57,18 @@ Public Class frmCatalogo
                 strNombreCliente = Fila("Nombre")
                 SaldoClienteXNombre = Fila("Saldo")
                 ZonaCliente = Fila("Zona")
+            Case "Proveedores"
+                intProveedor = Fila("intProveedor")
+                strProveedor = Fila("strProveedor")
+                strRFCProveedor = Fila("strRFC")
+                strDireccionProveedor = Fila("strDireccion")
+                strNoInteriorProveedor = Fila("strNoInterior")
+                strNoExteriorProveedor = Fila("strNoExterior")
+                strColoniaProveedor = Fila("strColonia")
+                strMunicipioProveedor = Fila("strMunicipio")
+                strEstadoProveedor = Fila("strEstado")
+                strTelefonoProveedor = Fila("strTelefono")
+                strTelefono2Proveedor = Fila("strTelefono2")
             Case Else
                 Exit Sub
         End Select

@@ -129,6 +129,16 @@ Namespace wsFidelidad
             Return CType(Me.Invoke("ReporteCanje", New Object() {Canje})(0), clsCanje())
         End Function
 
+        <SoapDocumentMethodAttribute(NS & "/InsertaCompra", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function InsertaCompra(ByVal Almacen As Integer, ByVal Proveedor As Integer, ByVal Comprobante As String, ByVal FechaComprobante As Date, ByVal Usuario As Integer) As Integer
+            Return CType(Me.Invoke("InsertaCompra", New Object() {Almacen, Proveedor, Comprobante, FechaComprobante, Usuario})(0), Integer)
+        End Function
+
+        <SoapDocumentMethodAttribute(NS & "/InsertaCompraDetalle", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function InsertaCompraDetalle(ByVal Compra As Integer, ByVal Producto As Integer, ByVal Cantidad As Integer) As String
+            Return CType(Me.Invoke("InsertaCompraDetalle", New Object() {Compra, Producto, Cantidad})(0), String)
+        End Function
+
         <SoapDocumentMethodAttribute(NS & "/ReporteCompra", RequestNamespace:=NS, ResponseNamespace:=NS)> _
         Public Function ReporteCompra(ByVal Compra As Integer) As clsBitacoraMovimientos()
             Return CType(Me.Invoke("ReporteCompra", New Object() {Compra})(0), clsBitacoraMovimientos())

@@ -16,6 +16,11 @@ Public Class Datos
     Public Canjes As New List(Of clsCanje)
     Public Estados As New List(Of clsEstado)
     Public Ciudades As New List(Of clsCiudad)
+    Public Centrales As New List(Of Integer)
+    Public Proveedores As New List(Of clsProveedor)
+    Public Compras As New List(Of Compra)
+    Public TiposMovimientos As New List(Of clsTiposMovimientos)
+    Public Movimientos As New List(Of Movimiento)
 End Class
 
 ''' <summary>
@@ -27,6 +32,36 @@ Public Class TipoCanje
     Public TipoCanje As Integer
     Public Puntos As Integer
     Public Pesos As Decimal
+End Class
+
+''' <summary>
+''' The header of a purchase; its lines are the movements of type "1" with its folio.
+''' </summary>
+<XmlType([Namespace]:=Servidor.NS)> _
+Public Class Compra
+    Public Folio As Integer
+    Public Fecha As Date
+    Public Almacen As Integer
+    Public Proveedor As Integer
+    Public Comprobante As String
+    Public FechaComprobante As Date
+    Public Usuario As Integer
+End Class
+
+''' <summary>
+''' A line of the movement log, of a type of TiposMovimientos and the folio of what it belongs to.
+''' The stock of a product in a warehouse is the sum of its lines: what comes in is positive.
+''' </summary>
+<XmlType([Namespace]:=Servidor.NS)> _
+Public Class Movimiento
+    Public Tipo As String
+    Public Folio As Integer
+    Public Almacen As Integer
+    Public Producto As Integer
+    Public Cantidad As Integer
+    Public Fecha As Date
+    Public Usuario As Integer
+    Public Comentarios As String = ""
 End Class
 
 Public Class Servicio
@@ -176,6 +211,77 @@ Public Class Servicio
 
     Public Function ReporteCanje(ByVal Canje As Integer) As clsCanje()
         Return D.Canjes.Where(Function(c) c.Canje = Canje).Select(AddressOf ConCliente).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The central warehouses of the zone (Centrales) are the ones that buy.
+    ''' </summary>
+    Public Function ObtenerAlmacenesCentrales_Compras(ByVal Zona As Integer, ByVal Usuario As Integer) As clsAlmacen()
+        Return ObtenerAlmacenes(Zona, Usuario).Where(Function(a) D.Centrales.Contains(a.Almacen)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Zona 0 gives every zone; the name and the RFC hold the texts given.
+    ''' </summary>
+    Public Function ListaProveedor(ByVal Zona As Integer, ByVal Nombre As String, ByVal RFC As String) As clsProveedor()
+        Return D.Proveedores.Where(Function(p) Coincide(Zona, p.intZona) AndAlso Contiene(p.strProveedor, Nombre) AndAlso Contiene(p.strRFC, RFC)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Records the header of a purchase under the next folio; InsertaCompraDetalle adds its lines.
+    ''' A supplier that isn't there, or a warehouse that doesn't buy, is refused.
+    ''' </summary>
+    Public Function InsertaCompra(ByVal Almacen As Integer, ByVal Proveedor As Integer, ByVal Comprobante As String, ByVal FechaComprobante As Date, ByVal Usuario As Integer) As Integer
+        If Not D.Proveedores.Any(Function(p) p.intProveedor = Proveedor) Then Throw New ArgumentException("No Existe el Proveedor")
+        If Not D.Centrales.Contains(Almacen) Then Throw New ArgumentException("El almacen no compra")
+        Dim Nueva As New Compra With {.Folio = D.Compras.Select(Function(c) c.Folio).DefaultIfEmpty().Max() + 1, .Fecha = Now, .Almacen = Almacen, .Proveedor = Proveedor, .Comprobante = If(Comprobante, ""), .FechaComprobante = FechaComprobante, .Usuario = Usuario}
+        D.Compras.Add(Nueva)
+        Return Nueva.Folio
+    End Function
+
+    ''' <summary>
+    ''' A line of the purchase: the pieces go into its warehouse. Answers the product's stock there
+    ''' after them.
+    ''' </summary>
+    Public Function InsertaCompraDetalle(ByVal Compra As Integer, ByVal Producto As Integer, ByVal Cantidad As Integer) As String
+        Dim C As Compra = D.Compras.First(Function(x) x.Folio = Compra)
+        If Not D.Productos.Any(Function(p) p.Producto = Producto) Then Throw New ArgumentException("No Existe el Producto")
+        If Cantidad <= 0 Then Throw New ArgumentException("La cantidad debe ser mayor que cero")
+        Dim Comentarios As String = "Compra " & Compra & ", " & D.Proveedores.First(Function(p) p.intProveedor = C.Proveedor).strProveedor & ", documento " & C.Comprobante
+        D.Movimientos.Add(New Movimiento With {.Tipo = "1", .Folio = Compra, .Almacen = C.Almacen, .Producto = Producto, .Cantidad = Cantidad, .Fecha = C.Fecha, .Usuario = C.Usuario, .Comentarios = Comentarios})
+        Return CStr(Existencia(C.Almacen, Producto))
+    End Function
+
+    ''' <summary>
+    ''' Zona and Almacen 0, and a Proveedor that is empty or 0, match every purchase; suma_articulos
+    ''' counts the pieces of its lines.
+    ''' </summary>
+    Public Function ObtenerCompras(ByVal Zona As Integer, ByVal Almacen As Integer, ByVal FechaInicial As Date, ByVal FechaFinal As Date, ByVal Proveedor As String) As clsCompras()
+        Return D.Compras.Where(Function(c) Coincide(Zona, BuscaAlmacen(c.Almacen).Zona) AndAlso Coincide(Almacen, c.Almacen) AndAlso Coincide(Val(Proveedor), c.Proveedor) AndAlso Entre(c.Fecha, FechaInicial, FechaFinal)).Select(Function(c) New clsCompras With {.Compra = c.Folio, .FechaCompra = c.Fecha, .Proveedor = D.Proveedores.First(Function(p) p.intProveedor = c.Proveedor).strProveedor, .Comprobante = c.Comprobante, .FechaComprobante = c.FechaComprobante, .intUsuario = c.Usuario, .intAlmacen = c.Almacen, .Almacen = BuscaAlmacen(c.Almacen).Nombre, .suma_articulos = Lineas("1", c.Folio).Sum(Function(m) m.Cantidad)}).ToArray()
+    End Function
+
+    Public Function ReporteCompra(ByVal Compra As Integer) As clsBitacoraMovimientos()
+        Return Lineas("1", Compra).Select(AddressOf ABitacora).ToArray()
+    End Function
+
+    Public Function Existencia(ByVal Almacen As Integer, ByVal Producto As Integer) As Integer
+        Return D.Movimientos.Where(Function(m) m.Almacen = Almacen AndAlso m.Producto = Producto).Sum(Function(m) m.Cantidad)
+    End Function
+
+    Private Function Lineas(ByVal Tipo As String, ByVal Folio As Integer) As IEnumerable(Of Movimiento)
+        Return D.Movimientos.Where(Function(m) m.Tipo = Tipo AndAlso m.Folio = Folio)
+    End Function
+
+    Private Function BuscaAlmacen(ByVal Almacen As Integer) As clsAlmacen
+        Return D.Almacenes.First(Function(a) a.Almacen = Almacen)
+    End Function
+
+    ''' <summary>
+    ''' A movement as the log shows it: names for the warehouse, type, product and user (without
+    ''' its domain).
+    ''' </summary>
+    Private Function ABitacora(ByVal M As Movimiento) As clsBitacoraMovimientos
+        Return New clsBitacoraMovimientos With {.ALMACEN = BuscaAlmacen(M.Almacen).Nombre, .TIPO_MOVIMIENTO = D.TiposMovimientos.First(Function(t) t.Tipo = M.Tipo).Descripcion, .PRODUCTO = D.Productos.First(Function(p) p.Producto = M.Producto).Nombre, .CANTIDAD = M.Cantidad, .FECHA = M.Fecha, .USUARIO = D.Usuarios(M.Usuario - 1).Split("\"c).Last(), .COMENTARIOS = M.Comentarios, .numero_cliente = "", .cliente = "", .numero_canje = ""}
     End Function
 
     ''' <summary>
