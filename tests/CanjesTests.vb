@@ -15,10 +15,6 @@ Public Class CanjesTests
         End Get
     End Property
 
-    Private Sub Boton(ByVal Texto As String)
-        Clic(Control(Of Button)("btn" & Texto))
-    End Sub
-
     Private Function Consulta(ByVal Zona As String, ByVal Almacen As String, ByVal De As Date, Optional ByVal Tarjeta As String = "", Optional ByVal Nombre As String = "") As Object()
         Canjes.cboZona.SelectedValue = Zona
         Canjes.cboAlmacen.SelectedValue = Almacen
@@ -38,12 +34,6 @@ Public Class CanjesTests
         Nuevo.nudCantidad.Value = Cantidad
         Boton("Guardar")
     End Sub
-
-    Private ReadOnly Property Mensaje As String
-        Get
-            Return Control(Of Label)("lblMensaje").Text
-        End Get
-    End Property
 
     <Fact>
     Public Sub Consulta_FiltraPorZonaAlmacenTarjetaNombreYFechas()

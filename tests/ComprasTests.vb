@@ -18,16 +18,6 @@ Public Class ComprasTests
         End Get
     End Property
 
-    Private ReadOnly Property Mensaje As String
-        Get
-            Return Control(Of Label)("lblMensaje").Text
-        End Get
-    End Property
-
-    Private Sub Boton(ByVal Texto As String)
-        Clic(Control(Of Button)("btn" & Texto))
-    End Sub
-
     Private Sub Agrega(ByVal Producto As String, ByVal Cantidad As Integer)
         Nueva.cboProducto.SelectedValue = Producto
         Nueva.nudCantidad.Value = Cantidad
@@ -60,8 +50,8 @@ Public Class ComprasTests
         Assert.Equal(3, Impreso.Length)
         Assert.StartsWith("ALMACEN CENTRAL LAGUNA" & vbTab & "COMPRA" & vbTab & "TERMO ACERO 500 ML" & vbTab & "4" & vbTab, Impreso(1))
         Assert.Contains("Compra 4, PROMOCIONALES DEL NORTE, documento B-15", Impreso(2))
-        Assert.Equal(34, Servidor.Servicio.Existencia(1, 10))
-        Assert.Equal(36, Servidor.Servicio.Existencia(1, 11))
+        Assert.Equal(29, Servidor.Servicio.Existencia(1, 10))
+        Assert.Equal(26, Servidor.Servicio.Existencia(1, 11))
         Assert.Same(Nueva, Control(Of Panel)("pnlContenido").Controls(0))
         Assert.Equal(0, Nueva.dgvDetalle.Rows.Count)
         Boton("Consultar")
@@ -95,7 +85,7 @@ Public Class ComprasTests
         Boton("Guardar")
         Assert.Equal("No Existe el Proveedor", Mensaje)
         Assert.Equal(3, Servidor.Servicio.D.Compras.Count)
-        Assert.Equal(30, Servidor.Servicio.Existencia(1, 10))
+        Assert.Equal(25, Servidor.Servicio.Existencia(1, 10))
         Assert.False(File.Exists(Reportes & "rptCompra.txt"))
     End Sub
 End Class

@@ -42,6 +42,19 @@ Public MustInherit Class Entorno
     End Function
 
     ''' <summary>
+    ''' Clicks the button of the bar with this text.
+    ''' </summary>
+    Protected Sub Boton(ByVal Texto As String)
+        Clic(Control(Of Button)("btn" & Texto))
+    End Sub
+
+    Protected ReadOnly Property Mensaje As String
+        Get
+            Return Control(Of Label)("lblMensaje").Text
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Presses a key on the control as the keyboard would: its KeyDown, then for Enter its KeyPress.
     ''' </summary>
     Protected Shared Sub Tecla(ByVal Destino As Control, ByVal Tecla As Keys)

@@ -139,6 +139,21 @@ Namespace wsFidelidad
             Return CType(Me.Invoke("InsertaCompraDetalle", New Object() {Compra, Producto, Cantidad})(0), String)
         End Function
 
+        <SoapDocumentMethodAttribute(NS & "/VerificarExistencia_Transferencia", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function VerificarExistencia_Transferencia(ByVal Almacen As Integer, ByVal Producto As Integer, ByVal Cantidad As Integer) As Boolean
+            Return CType(Me.Invoke("VerificarExistencia_Transferencia", New Object() {Almacen, Producto, Cantidad})(0), Boolean)
+        End Function
+
+        <SoapDocumentMethodAttribute(NS & "/UltimoTraspaso", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function UltimoTraspaso() As Integer
+            Return CType(Me.Invoke("UltimoTraspaso", New Object() {})(0), Integer)
+        End Function
+
+        <SoapDocumentMethodAttribute(NS & "/spInsertaTransferencia", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function spInsertaTransferencia(ByVal Traspaso As Integer, ByVal AlmacenDe As Integer, ByVal AlmacenA As Integer, ByVal Producto As Integer, ByVal Cantidad As Integer, ByVal Comentarios As String, ByVal Usuario As Integer) As String
+            Return CType(Me.Invoke("spInsertaTransferencia", New Object() {Traspaso, AlmacenDe, AlmacenA, Producto, Cantidad, Comentarios, Usuario})(0), String)
+        End Function
+
         <SoapDocumentMethodAttribute(NS & "/ReporteCompra", RequestNamespace:=NS, ResponseNamespace:=NS)> _
         Public Function ReporteCompra(ByVal Compra As Integer) As clsBitacoraMovimientos()
             Return CType(Me.Invoke("ReporteCompra", New Object() {Compra})(0), clsBitacoraMovimientos())

@@ -19,6 +19,8 @@ Public Class Datos
     Public Centrales As New List(Of Integer)
     Public Proveedores As New List(Of clsProveedor)
     Public Compras As New List(Of Compra)
+    Public Traspasos As New List(Of Traspaso)
+    Public EstatusTraspasos As New List(Of clsEstatusTraspasos)
     Public TiposMovimientos As New List(Of clsTiposMovimientos)
     Public Movimientos As New List(Of Movimiento)
 End Class
@@ -46,6 +48,22 @@ Public Class Compra
     Public Comprobante As String
     Public FechaComprobante As Date
     Public Usuario As Integer
+End Class
+
+''' <summary>
+''' The header of a transfer; its lines are the movements of type "2" with its folio, out of
+''' AlmacenDe when it is sent and into AlmacenA when Recibio (a user; 0 while on its way) gets it.
+''' </summary>
+<XmlType([Namespace]:=Servidor.NS)> _
+Public Class Traspaso
+    Public Folio As Integer
+    Public Fecha As Date
+    Public AlmacenDe As Integer
+    Public AlmacenA As Integer
+    Public Comentarios As String
+    Public Usuario As Integer
+    Public Recibio As Integer
+    Public FechaRecibido As Date
 End Class
 
 ''' <summary>
@@ -214,10 +232,14 @@ Public Class Servicio
     End Function
 
     ''' <summary>
-    ''' The central warehouses of the zone (Centrales) are the ones that buy.
+    ''' The central warehouses of the zone (Centrales) are the ones that buy and send.
     ''' </summary>
-    Public Function ObtenerAlmacenesCentrales_Compras(ByVal Zona As Integer, ByVal Usuario As Integer) As clsAlmacen()
+    Public Function ObtenerAlmacenesCentrales(ByVal Zona As Integer, ByVal Usuario As Integer) As clsAlmacen()
         Return ObtenerAlmacenes(Zona, Usuario).Where(Function(a) D.Centrales.Contains(a.Almacen)).ToArray()
+    End Function
+
+    Public Function ObtenerAlmacenesCentrales_Compras(ByVal Zona As Integer, ByVal Usuario As Integer) As clsAlmacen()
+        Return ObtenerAlmacenesCentrales(Zona, Usuario)
     End Function
 
     ''' <summary>
@@ -264,6 +286,72 @@ Public Class Servicio
         Return Lineas("1", Compra).Select(AddressOf ABitacora).ToArray()
     End Function
 
+    Public Function VerificarExistencia_Transferencia(ByVal Almacen As Integer, ByVal Producto As Integer, ByVal Cantidad As Integer) As Boolean
+        Return Existencia(Almacen, Producto) >= Cantidad
+    End Function
+
+    Public Function UltimoTraspaso() As Integer
+        Return D.Traspasos.Select(Function(t) t.Folio).DefaultIfEmpty().Max()
+    End Function
+
+    ''' <summary>
+    ''' A line of the transfer Traspaso, which the first line opens: the pieces leave AlmacenDe now
+    ''' and reach AlmacenA when it is received. A line that AlmacenDe can't cover, the same
+    ''' warehouse at both ends, or a line for another transfer's warehouses is refused.
+    ''' </summary>
+    Public Function spInsertaTransferencia(ByVal Traspaso As Integer, ByVal AlmacenDe As Integer, ByVal AlmacenA As Integer, ByVal Producto As Integer, ByVal Cantidad As Integer, ByVal Comentarios As String, ByVal Usuario As Integer) As String
+        If AlmacenDe = AlmacenA Then Throw New ArgumentException("El almacen destino debe ser otro")
+        If Cantidad <= 0 Then Throw New ArgumentException("La cantidad debe ser mayor que cero")
+        If Not VerificarExistencia_Transferencia(AlmacenDe, Producto, Cantidad) Then Throw New ArgumentException("No hay existencia suficiente en " & BuscaAlmacen(AlmacenDe).Nombre)
+        Dim T As Traspaso = D.Traspasos.FirstOrDefault(Function(x) x.Folio = Traspaso)
+        If T Is Nothing Then
+            T = New Traspaso With {.Folio = Traspaso, .Fecha = Now, .AlmacenDe = AlmacenDe, .AlmacenA = AlmacenA, .Comentarios = If(Comentarios, ""), .Usuario = Usuario}
+            D.Traspasos.Add(T)
+        ElseIf T.AlmacenDe <> AlmacenDe OrElse T.AlmacenA <> AlmacenA Then
+            Throw New ArgumentException("El traspaso " & Traspaso & " es de otros almacenes")
+        End If
+        D.Movimientos.Add(New Movimiento With {.Tipo = "2", .Folio = Traspaso, .Almacen = AlmacenDe, .Producto = Producto, .Cantidad = -Cantidad, .Fecha = T.Fecha, .Usuario = Usuario, .Comentarios = "Traspaso " & Traspaso & " a " & BuscaAlmacen(AlmacenA).Nombre})
+        Return CStr(Existencia(AlmacenDe, Producto))
+    End Function
+
+    Public Function ObtenerTiposEstatusTraspasos() As clsEstatusTraspasos()
+        Return D.EstatusTraspasos.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' AlmacenDe and AlmacenA 0 match every warehouse; Estatus 1 gives those on their way, 2 those
+    ''' received, 0 both. TotalProductos counts the pieces sent.
+    ''' </summary>
+    Public Function ObtenerTraspasos(ByVal AlmacenDe As Integer, ByVal AlmacenA As Integer, ByVal FechaInicial As Date, ByVal FechaFinal As Date, ByVal Estatus As Integer) As clsTrapasos()
+        Return D.Traspasos.Where(Function(t) Coincide(AlmacenDe, t.AlmacenDe) AndAlso Coincide(AlmacenA, t.AlmacenA) AndAlso Coincide(Estatus, If(t.Recibio = 0, 1, 2)) AndAlso Entre(t.Fecha, FechaInicial, FechaFinal)).Select(Function(t) ComoTrapaso(t, Salidas(t).Sum(Function(m) -m.Cantidad))).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' One row for each line of the transfer.
+    ''' </summary>
+    Public Function ReporteTraspaso(ByVal Traspaso As Integer) As clsTrapasos()
+        Dim T As Traspaso = D.Traspasos.First(Function(x) x.Folio = Traspaso)
+        Return Salidas(T).Select(Function(m) ComoTrapaso(T, -m.Cantidad, m.Producto)).ToArray()
+    End Function
+
+    Private Function Salidas(ByVal T As Traspaso) As IEnumerable(Of Movimiento)
+        Return Lineas("2", T.Folio).Where(Function(m) m.Almacen = T.AlmacenDe)
+    End Function
+
+    Private Function ComoTrapaso(ByVal T As Traspaso, ByVal Cantidad As Integer, Optional ByVal Producto As Integer = 0) As clsTrapasos
+        Return New clsTrapasos With {.intTransferencia = T.Folio, .datfecha = T.Fecha, .intProducto = Producto, .strProducto = If(Producto = 0, "", D.Productos.First(Function(p) p.Producto = Producto).Nombre),
+            .intAlmacenDe = T.AlmacenDe, .strAlmacenDe = BuscaAlmacen(T.AlmacenDe).Nombre, .intAlmacenA = T.AlmacenA, .strAlmacenA = BuscaAlmacen(T.AlmacenA).Nombre, .intCantidad = Cantidad, .TotalProductos = Cantidad, .intActivo = 1,
+            .Estatus = If(T.Recibio = 0, "POR ENTREGAR", "ENTREGADA"), .datFechaAlta = T.Fecha.ToString("dd-MM-yyyy HH:mm"), .strUsuarioAlta = NombreUsuario(T.Usuario), .strcomentarios = T.Comentarios,
+            .intEntregada = If(T.Recibio = 0, 0, 1), .intUsuarioRecibido = T.Recibio, .strUsuarioRecibio = If(T.Recibio = 0, "", NombreUsuario(T.Recibio)), .FechaEntregada = T.FechaRecibido}
+    End Function
+
+    ''' <summary>
+    ''' The user's name without its domain.
+    ''' </summary>
+    Private Function NombreUsuario(ByVal Usuario As Integer) As String
+        Return D.Usuarios(Usuario - 1).Split("\"c).Last()
+    End Function
+
     Public Function Existencia(ByVal Almacen As Integer, ByVal Producto As Integer) As Integer
         Return D.Movimientos.Where(Function(m) m.Almacen = Almacen AndAlso m.Producto = Producto).Sum(Function(m) m.Cantidad)
     End Function
@@ -277,11 +365,10 @@ Public Class Servicio
     End Function
 
     ''' <summary>
-    ''' A movement as the log shows it: names for the warehouse, type, product and user (without
-    ''' its domain).
+    ''' A movement as the log shows it: names for the warehouse, type, product and user.
     ''' </summary>
     Private Function ABitacora(ByVal M As Movimiento) As clsBitacoraMovimientos
-        Return New clsBitacoraMovimientos With {.ALMACEN = BuscaAlmacen(M.Almacen).Nombre, .TIPO_MOVIMIENTO = D.TiposMovimientos.First(Function(t) t.Tipo = M.Tipo).Descripcion, .PRODUCTO = D.Productos.First(Function(p) p.Producto = M.Producto).Nombre, .CANTIDAD = M.Cantidad, .FECHA = M.Fecha, .USUARIO = D.Usuarios(M.Usuario - 1).Split("\"c).Last(), .COMENTARIOS = M.Comentarios, .numero_cliente = "", .cliente = "", .numero_canje = ""}
+        Return New clsBitacoraMovimientos With {.ALMACEN = BuscaAlmacen(M.Almacen).Nombre, .TIPO_MOVIMIENTO = D.TiposMovimientos.First(Function(t) t.Tipo = M.Tipo).Descripcion, .PRODUCTO = D.Productos.First(Function(p) p.Producto = M.Producto).Nombre, .CANTIDAD = M.Cantidad, .FECHA = M.Fecha, .USUARIO = NombreUsuario(M.Usuario), .COMENTARIOS = M.Comentarios, .numero_cliente = "", .cliente = "", .numero_canje = ""}
     End Function
 
     ''' <summary>
