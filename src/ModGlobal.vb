@@ -676,6 +676,20 @@ Module ModGlobal
         Next
     End Sub
 
+    ''' <summary>
+    ''' An empty list of product lines (Producto, Descripcion, Cantidad) for a new purchase or
+    ''' transfer.
+    ''' </summary>
+    Public Function NuevasLineas() As DataTable
+        Dim dt As New DataTable
+        With dt.Columns
+            .Add("Producto")
+            .Add("Descripcion")
+            .Add("Cantidad", GetType(Integer))
+        End With
+        Return dt
+    End Function
+
     Public Sub CargaProductos_con_Todos(ByVal Zona As Integer)
         dtProd = New DataTable
         With dtProd.Columns

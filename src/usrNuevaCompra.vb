@@ -29,10 +29,7 @@ Public Class usrNuevaCompra
         cboProducto.DisplayMember = "Descripcion"
         cboProducto.ValueMember = "Producto"
         cboProducto.DataSource = dtProd
-        Lineas = New DataTable
-        Lineas.Columns.Add("Producto")
-        Lineas.Columns.Add("Descripcion")
-        Lineas.Columns.Add("Cantidad", GetType(Integer))
+        Lineas = NuevasLineas()
         dgvDetalle.DataSource = Lineas
     End Sub
 

@@ -28,10 +28,7 @@ Public Class usrTransferencias
         cboProducto.DisplayMember = "Descripcion"
         cboProducto.ValueMember = "Producto"
         cboProducto.DataSource = dtProd
-        Lineas = New DataTable
-        Lineas.Columns.Add("Producto")
-        Lineas.Columns.Add("Descripcion")
-        Lineas.Columns.Add("Cantidad", GetType(Integer))
+        Lineas = NuevasLineas()
         dgvDetalle.DataSource = Lineas
     End Sub
 
