@@ -677,8 +677,8 @@ Module ModGlobal
     End Sub
 
     ''' <summary>
-    ''' An empty list of product lines (Producto, Descripcion, Cantidad) for a new purchase or
-    ''' transfer.
+    ''' An empty list of product lines (Producto, Descripcion, Cantidad) for a new purchase,
+    ''' transfer or promotion.
     ''' </summary>
     Public Function NuevasLineas() As DataTable
         Dim dt As New DataTable
@@ -688,6 +688,19 @@ Module ModGlobal
             .Add("Cantidad", GetType(Integer))
         End With
         Return dt
+    End Function
+
+    ''' <summary>
+    ''' The first line that the warehouse's stock can't cover, told as a message; "" when it covers
+    ''' them all.
+    ''' </summary>
+    Public Function FaltaExistencia(ByVal Almacen As Integer, ByVal NombreAlmacen As String, ByVal Lineas As DataTable) As String
+        For Each Linea As DataRow In Lineas.Rows
+            If Not ws.VerificarExistencia_Transferencia(Almacen, Linea("Producto"), Linea("Cantidad")) Then
+                Return "No hay existencia de " & Linea("Cantidad") & " " & Linea("Descripcion") & " en " & NombreAlmacen
+            End If
+        Next
+        Return ""
     End Function
 
     Public Sub CargaProductos_con_Todos(ByVal Zona As Integer)

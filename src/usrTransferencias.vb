@@ -44,12 +44,8 @@ Public Class usrTransferencias
     Public Sub Guardar()
         If Lineas.Rows.Count = 0 Then RaiseEvent Mensaje("Agregue al menos un producto") : Exit Sub
         Try
-            For Each Linea As DataRow In Lineas.Rows
-                If Not ws.VerificarExistencia_Transferencia(Val(cboDe.SelectedValue), Linea("Producto"), Linea("Cantidad")) Then
-                    RaiseEvent Mensaje("No hay existencia de " & Linea("Cantidad") & " " & Linea("Descripcion") & " en " & cboDe.Text)
-                    Exit Sub
-                End If
-            Next
+            Dim Falta As String = FaltaExistencia(Val(cboDe.SelectedValue), cboDe.Text, Lineas)
+            If Falta <> "" Then RaiseEvent Mensaje(Falta) : Exit Sub
             Dim Traspaso As Integer = ws.UltimoTraspaso() + 1
             For Each Linea As DataRow In Lineas.Rows
                 ws.spInsertaTransferencia(Traspaso, Val(cboDe.SelectedValue), Val(cboA.SelectedValue), Linea("Producto"), Linea("Cantidad"), txtComentarios.Text, IDUsuario)

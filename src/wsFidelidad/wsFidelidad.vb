@@ -154,6 +154,16 @@ Namespace wsFidelidad
             Return CType(Me.Invoke("spInsertaTransferencia", New Object() {Traspaso, AlmacenDe, AlmacenA, Producto, Cantidad, Comentarios, Usuario})(0), String)
         End Function
 
+        <SoapDocumentMethodAttribute(NS & "/UltimaPromocion", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function UltimaPromocion() As Integer
+            Return CType(Me.Invoke("UltimaPromocion", New Object() {})(0), Integer)
+        End Function
+
+        <SoapDocumentMethodAttribute(NS & "/InsertaPromocion", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function InsertaPromocion(ByVal Promocion As Integer, ByVal Almacen As Integer, ByVal Producto As Integer, ByVal Cantidad As Integer, ByVal Tipo As Integer, ByVal Comentarios As String, ByVal Merma As Integer, ByVal Usuario As Integer) As String
+            Return CType(Me.Invoke("InsertaPromocion", New Object() {Promocion, Almacen, Producto, Cantidad, Tipo, Comentarios, Merma, Usuario})(0), String)
+        End Function
+
         <SoapDocumentMethodAttribute(NS & "/ReporteCompra", RequestNamespace:=NS, ResponseNamespace:=NS)> _
         Public Function ReporteCompra(ByVal Compra As Integer) As clsBitacoraMovimientos()
             Return CType(Me.Invoke("ReporteCompra", New Object() {Compra})(0), clsBitacoraMovimientos())

@@ -23,6 +23,8 @@ Public Class Datos
     Public EstatusTraspasos As New List(Of clsEstatusTraspasos)
     Public TiposMovimientos As New List(Of clsTiposMovimientos)
     Public Movimientos As New List(Of Movimiento)
+    Public TiposPromocion As New List(Of clsEstatusTraspasos)
+    Public Promociones As New List(Of Promocion)
 End Class
 
 ''' <summary>
@@ -64,6 +66,21 @@ Public Class Traspaso
     Public Usuario As Integer
     Public Recibio As Integer
     Public FechaRecibido As Date
+End Class
+
+''' <summary>
+''' The header of a promotion, or of a merma (a write-off); its lines are the movements of type
+''' "3" with its folio, out of its warehouse.
+''' </summary>
+<XmlType([Namespace]:=Servidor.NS)> _
+Public Class Promocion
+    Public Folio As Integer
+    Public Fecha As Date
+    Public Almacen As Integer
+    Public Tipo As Integer
+    Public Comentarios As String
+    Public Merma As Boolean
+    Public Usuario As Integer
 End Class
 
 ''' <summary>
@@ -343,6 +360,56 @@ Public Class Servicio
             .intAlmacenDe = T.AlmacenDe, .strAlmacenDe = BuscaAlmacen(T.AlmacenDe).Nombre, .intAlmacenA = T.AlmacenA, .strAlmacenA = BuscaAlmacen(T.AlmacenA).Nombre, .intCantidad = Cantidad, .TotalProductos = Cantidad, .intActivo = 1,
             .Estatus = If(T.Recibio = 0, "POR ENTREGAR", "ENTREGADA"), .datFechaAlta = T.Fecha.ToString("dd-MM-yyyy HH:mm"), .strUsuarioAlta = NombreUsuario(T.Usuario), .strcomentarios = T.Comentarios,
             .intEntregada = If(T.Recibio = 0, 0, 1), .intUsuarioRecibido = T.Recibio, .strUsuarioRecibio = If(T.Recibio = 0, "", NombreUsuario(T.Recibio)), .FechaEntregada = T.FechaRecibido}
+    End Function
+
+    Public Function ObtenerContactoPromocion() As clsEstatusTraspasos()
+        Return D.TiposPromocion.ToArray()
+    End Function
+
+    Public Function UltimaPromocion() As Integer
+        Return D.Promociones.Select(Function(p) p.Folio).DefaultIfEmpty().Max()
+    End Function
+
+    ''' <summary>
+    ''' A line of the promotion Promocion, which the first line opens: the pieces leave the
+    ''' warehouse. A type that isn't there, a line the warehouse can't cover, or a line for another
+    ''' promotion's warehouse is refused.
+    ''' </summary>
+    Public Function InsertaPromocion(ByVal Promocion As Integer, ByVal Almacen As Integer, ByVal Producto As Integer, ByVal Cantidad As Integer, ByVal Tipo As Integer, ByVal Comentarios As String, ByVal Merma As Integer, ByVal Usuario As Integer) As String
+        If Not D.TiposPromocion.Any(Function(t) t.Tipo = Tipo) Then Throw New ArgumentException("No Existe el Tipo de Promocion")
+        If Cantidad <= 0 Then Throw New ArgumentException("La cantidad debe ser mayor que cero")
+        If Not VerificarExistencia_Transferencia(Almacen, Producto, Cantidad) Then Throw New ArgumentException("No hay existencia suficiente en " & BuscaAlmacen(Almacen).Nombre)
+        Dim P As Promocion = D.Promociones.FirstOrDefault(Function(x) x.Folio = Promocion)
+        If P Is Nothing Then
+            P = New Promocion With {.Folio = Promocion, .Fecha = Now, .Almacen = Almacen, .Tipo = Tipo, .Comentarios = If(Comentarios, ""), .Merma = Merma = 1, .Usuario = Usuario}
+            D.Promociones.Add(P)
+        ElseIf P.Almacen <> Almacen Then
+            Throw New ArgumentException("La promocion " & Promocion & " es de otro almacen")
+        End If
+        D.Movimientos.Add(New Movimiento With {.Tipo = "3", .Folio = Promocion, .Almacen = Almacen, .Producto = Producto, .Cantidad = -Cantidad, .Fecha = P.Fecha, .Usuario = Usuario, .Comentarios = If(P.Merma, "Merma ", "Promocion ") & Promocion & " " & P.Comentarios})
+        Return CStr(Existencia(Almacen, Producto))
+    End Function
+
+    ''' <summary>
+    ''' Almacen 0 and a Tipo of "0" match every promotion; Merma 1 gives the mermas, else the
+    ''' promotions. intCantidad counts the pieces given out.
+    ''' </summary>
+    Public Function ObtenerPromociones(ByVal Almacen As Integer, ByVal FechaInicial As Date, ByVal FechaFinal As Date, ByVal Tipo As String, ByVal Merma As Integer) As clsPromociones()
+        Return D.Promociones.Where(Function(p) Coincide(Almacen, p.Almacen) AndAlso Coincide(Val(Tipo), p.Tipo) AndAlso p.Merma = (Merma = 1) AndAlso Entre(p.Fecha, FechaInicial, FechaFinal)).Select(Function(p) ComoPromocion(p, -Lineas("3", p.Folio).Sum(Function(m) m.Cantidad))).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' One row for each line of the promotion.
+    ''' </summary>
+    Public Function ReportePromocion(ByVal Promocion As Integer) As clsPromociones()
+        Dim P As Promocion = D.Promociones.First(Function(x) x.Folio = Promocion)
+        Return Lineas("3", Promocion).Select(Function(m) ComoPromocion(P, -m.Cantidad, m.Producto)).ToArray()
+    End Function
+
+    Private Function ComoPromocion(ByVal P As Promocion, ByVal Cantidad As Integer, Optional ByVal Producto As Integer = 0) As clsPromociones
+        Return New clsPromociones With {.intPromocion = P.Folio, .datfecha = P.Fecha, .intAlmacen = P.Almacen, .strAlmacen = BuscaAlmacen(P.Almacen).Nombre, .intProducto = Producto, .strProducto = If(Producto = 0, "", D.Productos.First(Function(x) x.Producto = Producto).Nombre),
+            .intCantidad = Cantidad, .intUsuario = P.Usuario, .strUsuario = NombreUsuario(P.Usuario), .strComentarios = P.Comentarios, .datFechaAlta = P.Fecha.ToString("dd-MM-yyyy HH:mm"),
+            .strTipoPromocion = D.TiposPromocion.First(Function(t) t.Tipo = P.Tipo).Descripcion, .Merma = If(P.Merma, "SI", "NO")}
     End Function
 
     ''' <summary>
