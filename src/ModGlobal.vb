@@ -724,6 +724,15 @@ Module ModGlobal
         Next
     End Sub
 
+    ''' <summary>
+    ''' Shows in the combo the products that CargaProductos or CargaProductos_con_Todos loaded last.
+    ''' </summary>
+    Public Sub MuestraProductos(ByVal Combo As ComboBox)
+        Combo.DisplayMember = "Descripcion"
+        Combo.ValueMember = "Producto"
+        Combo.DataSource = dtProd
+    End Sub
+
     Public Sub BuscaProveedores(ByVal intZona As Integer, ByVal strNombre As String, ByVal strRFC As String)
         dtProveedores = New DataTable
         With dtProveedores.Columns

@@ -26,9 +26,7 @@ Public Class usrNuevaCompra
     Private Sub cboZona_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboZona.SelectedIndexChanged
         CargaAlmacenesCentral_Compras(Val(cboZona.SelectedValue), cboAlmacen)
         CargaProductos(Val(cboZona.SelectedValue))
-        cboProducto.DisplayMember = "Descripcion"
-        cboProducto.ValueMember = "Producto"
-        cboProducto.DataSource = dtProd
+        MuestraProductos(cboProducto)
         Lineas = NuevasLineas()
         dgvDetalle.DataSource = Lineas
     End Sub

@@ -24,9 +24,7 @@ Public Class usrPromociones
     Private Sub cboZona_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboZona.SelectedIndexChanged
         CargaAlmacenes(Val(cboZona.SelectedValue), cboAlmacen)
         CargaProductos(Val(cboZona.SelectedValue))
-        cboProducto.DisplayMember = "Descripcion"
-        cboProducto.ValueMember = "Producto"
-        cboProducto.DataSource = dtProd
+        MuestraProductos(cboProducto)
         Lineas = NuevasLineas()
         dgvDetalle.DataSource = Lineas
     End Sub

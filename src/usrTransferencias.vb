@@ -25,9 +25,7 @@ Public Class usrTransferencias
         CargaAlmacenesCentral(Val(cboZona.SelectedValue), cboDe)
         CargaAlmacenes(Val(cboZona.SelectedValue), cboA)
         CargaProductos(Val(cboZona.SelectedValue))
-        cboProducto.DisplayMember = "Descripcion"
-        cboProducto.ValueMember = "Producto"
-        cboProducto.DataSource = dtProd
+        MuestraProductos(cboProducto)
         Lineas = NuevasLineas()
         dgvDetalle.DataSource = Lineas
     End Sub
