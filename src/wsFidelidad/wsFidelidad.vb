@@ -164,6 +164,16 @@ Namespace wsFidelidad
             Return CType(Me.Invoke("InsertaPromocion", New Object() {Promocion, Almacen, Producto, Cantidad, Tipo, Comentarios, Merma, Usuario})(0), String)
         End Function
 
+        <SoapDocumentMethodAttribute(NS & "/ultimoajuste", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function ultimoajuste() As Integer
+            Return CType(Me.Invoke("ultimoajuste", New Object() {})(0), Integer)
+        End Function
+
+        <SoapDocumentMethodAttribute(NS & "/InsertaAjuste", RequestNamespace:=NS, ResponseNamespace:=NS)> _
+        Public Function InsertaAjuste(ByVal Ajuste As Integer, ByVal Almacen As Integer, ByVal Producto As Integer, ByVal Cantidad As Integer, ByVal Maquina As String, ByVal Usuario As Integer) As String
+            Return CType(Me.Invoke("InsertaAjuste", New Object() {Ajuste, Almacen, Producto, Cantidad, Maquina, Usuario})(0), String)
+        End Function
+
         <SoapDocumentMethodAttribute(NS & "/ReporteCompra", RequestNamespace:=NS, ResponseNamespace:=NS)> _
         Public Function ReporteCompra(ByVal Compra As Integer) As clsBitacoraMovimientos()
             Return CType(Me.Invoke("ReporteCompra", New Object() {Compra})(0), clsBitacoraMovimientos())

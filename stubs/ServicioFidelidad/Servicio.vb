@@ -25,6 +25,7 @@ Public Class Datos
     Public Movimientos As New List(Of Movimiento)
     Public TiposPromocion As New List(Of clsEstatusTraspasos)
     Public Promociones As New List(Of Promocion)
+    Public Minimos As New List(Of clsExistenciasMinimas)
 End Class
 
 ''' <summary>
@@ -97,6 +98,7 @@ Public Class Movimiento
     Public Fecha As Date
     Public Usuario As Integer
     Public Comentarios As String = ""
+    Public Maquina As String = ""
 End Class
 
 Public Class Servicio
@@ -410,6 +412,70 @@ Public Class Servicio
         Return New clsPromociones With {.intPromocion = P.Folio, .datfecha = P.Fecha, .intAlmacen = P.Almacen, .strAlmacen = BuscaAlmacen(P.Almacen).Nombre, .intProducto = Producto, .strProducto = If(Producto = 0, "", D.Productos.First(Function(x) x.Producto = Producto).Nombre),
             .intCantidad = Cantidad, .intUsuario = P.Usuario, .strUsuario = NombreUsuario(P.Usuario), .strComentarios = P.Comentarios, .datFechaAlta = P.Fecha.ToString("dd-MM-yyyy HH:mm"),
             .strTipoPromocion = D.TiposPromocion.First(Function(t) t.Tipo = P.Tipo).Descripcion, .Merma = If(P.Merma, "SI", "NO")}
+    End Function
+
+    Public Function ObtenerTiposMovimientos() As clsTiposMovimientos()
+        Return D.TiposMovimientos.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The stock of each active product in each active warehouse of its zone, beside the
+    ''' minimum set for it (Minimos; 0 when none is). Zona, Almacen and Producto 0 match all;
+    ''' Minimo 1 keeps only the products at or below their minimum. Accion comes back as given.
+    ''' </summary>
+    Public Function ObtenerExistenciasMinimas(ByVal Zona As Integer, ByVal Almacen As Integer, ByVal Accion As String, ByVal Producto As Integer, ByVal Minimo As Integer) As clsExistenciasMinimas()
+        Dim Lista As New List(Of clsExistenciasMinimas)
+        For Each A As clsAlmacen In D.Almacenes.Where(Function(x) x.Activo AndAlso Coincide(Zona, x.Zona) AndAlso Coincide(Almacen, x.Almacen))
+            For Each P As clsProducto In D.Productos.Where(Function(x) x.Activo AndAlso x.Zona = A.Zona AndAlso Coincide(Producto, x.Producto))
+                Dim Fila As New clsExistenciasMinimas With {.intAlmacen = A.Almacen, .intProducto = P.Producto, .Producto = P.Nombre, .accion = If(Accion, ""), .Existencia = Existencia(A.Almacen, P.Producto),
+                    .MinimoExistencia = D.Minimos.Where(Function(m) m.intAlmacen = A.Almacen AndAlso m.intProducto = P.Producto).Select(Function(m) m.MinimoExistencia).FirstOrDefault()}
+                If Minimo <> 1 OrElse Fila.Existencia <= Fila.MinimoExistencia Then Lista.Add(Fila)
+            Next
+        Next
+        Return Lista.ToArray()
+    End Function
+
+    Public Function ultimoajuste() As Integer
+        Return D.Movimientos.Where(Function(m) m.Tipo = "4").Select(Function(m) m.Folio).DefaultIfEmpty().Max()
+    End Function
+
+    ''' <summary>
+    ''' A line of the adjustment Ajuste, made on the machine: Cantidad, the counted stock less the
+    ''' stock, goes into the warehouse. Answers the product's stock there after it.
+    ''' </summary>
+    Public Function InsertaAjuste(ByVal Ajuste As Integer, ByVal Almacen As Integer, ByVal Producto As Integer, ByVal Cantidad As Integer, ByVal Maquina As String, ByVal Usuario As Integer) As String
+        D.Movimientos.Add(New Movimiento With {.Tipo = "4", .Folio = Ajuste, .Almacen = Almacen, .Producto = Producto, .Cantidad = Cantidad, .Fecha = Now, .Usuario = Usuario, .Maquina = If(Maquina, ""), .Comentarios = "Ajuste " & Ajuste & " por revision"})
+        Return CStr(Existencia(Almacen, Producto))
+    End Function
+
+    ''' <summary>
+    ''' The adjustment lines made on the machine in the warehouse on the day of Fecha.
+    ''' </summary>
+    Public Function ReporteAjuste(ByVal Fecha As Date, ByVal Maquina As String, ByVal Almacen As Integer) As clsBitacoraMovimientos()
+        Return D.Movimientos.Where(Function(m) m.Tipo = "4" AndAlso m.Almacen = Almacen AndAlso Entre(m.Fecha, Fecha, Fecha) AndAlso String.Equals(m.Maquina, Maquina, StringComparison.OrdinalIgnoreCase)).Select(Function(m) ConPeriodo(ABitacora(m), Fecha, Fecha)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The log of the warehouse between the two days, in date order: the movements, and for type
+    ''' "5" the redemptions with their card, customer, folio, pesos and points. Almacen and Producto
+    ''' 0, and type "0", match all.
+    ''' </summary>
+    Public Function ObtenerBitacora(ByVal Almacen As Integer, ByVal FechaInicial As Date, ByVal FechaFinal As Date, ByVal Producto As Integer, ByVal TipoMovimiento As String) As clsBitacoraMovimientos()
+        Dim Tipo As Integer = Val(TipoMovimiento)
+        Dim Lista = D.Movimientos.Where(Function(m) Coincide(Tipo, Val(m.Tipo)) AndAlso Coincide(Almacen, m.Almacen) AndAlso Coincide(Producto, m.Producto) AndAlso Entre(m.Fecha, FechaInicial, FechaFinal)).Select(AddressOf ABitacora)
+        If Coincide(Tipo, 5) Then Lista = Lista.Concat(D.Canjes.Where(Function(c) Coincide(Almacen, c.Almacen) AndAlso Coincide(Producto, c.Producto) AndAlso Entre(c.Fecha, FechaInicial, FechaFinal)).Select(AddressOf CanjeABitacora))
+        Return Lista.OrderBy(Function(b) b.FECHA).Select(Function(b) ConPeriodo(b, FechaInicial, FechaFinal)).ToArray()
+    End Function
+
+    Private Function CanjeABitacora(ByVal C As clsCanje) As clsBitacoraMovimientos
+        Dim B As clsBitacoraMovimientos = ABitacora(New Movimiento With {.Tipo = "5", .Almacen = C.Almacen, .Producto = C.Producto, .Cantidad = C.Cantidad, .Fecha = C.Fecha, .Usuario = C.Usuario, .Comentarios = "Canje " & C.Canje})
+        B.numero_cliente = CStr(C.Tarjeta) : B.cliente = ConCliente(C).Nombre : B.numero_canje = CStr(C.Canje) : B.importe = CInt(C.Pesos) : B.puntos = C.Puntos
+        Return B
+    End Function
+
+    Private Shared Function ConPeriodo(ByVal B As clsBitacoraMovimientos, ByVal FechaInicial As Date, ByVal FechaFinal As Date) As clsBitacoraMovimientos
+        B.FECHA_INICIAL = FechaInicial : B.FECHA_FINAL = FechaFinal
+        Return B
     End Function
 
     ''' <summary>
