@@ -725,6 +725,15 @@ Module ModGlobal
     End Sub
 
     ''' <summary>
+    ''' Shows the zones of CargarZonas in the combo, by their short name.
+    ''' </summary>
+    Public Sub MuestraZonas(ByVal Combo As ComboBox)
+        Combo.DisplayMember = "NombreCorto"
+        Combo.ValueMember = "Empresa"
+        Combo.DataSource = CargarZonas()
+    End Sub
+
+    ''' <summary>
     ''' Shows in the combo the products that CargaProductos or CargaProductos_con_Todos loaded last.
     ''' </summary>
     Public Sub MuestraProductos(ByVal Combo As ComboBox)

@@ -7,9 +7,7 @@ Public Class usrCanjes
     ''' both dates to today and empties the grid.
     ''' </summary>
     Public Sub Inicio()
-        cboZona.DisplayMember = "NombreCorto"
-        cboZona.ValueMember = "Empresa"
-        cboZona.DataSource = CargarZonas()
+        MuestraZonas(cboZona)
         txtTarjeta.Text = ""
         txtNombre.Text = ""
         dtpDe.Value = Today

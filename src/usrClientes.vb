@@ -7,9 +7,7 @@ Public Class usrClientes
     ''' Reloads the zones, clears the card and name, leaves the dates out and empties the grid.
     ''' </summary>
     Public Sub Inicio()
-        cboZona.DisplayMember = "NombreCorto"
-        cboZona.ValueMember = "Empresa"
-        cboZona.DataSource = CargarZonas()
+        MuestraZonas(cboZona)
         txtTarjeta.Text = ""
         txtNombre.Text = ""
         dtpDe.Checked = False

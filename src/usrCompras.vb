@@ -8,9 +8,7 @@ Public Class usrCompras
     ''' dates to today and empties the grid and its total.
     ''' </summary>
     Public Sub Inicio()
-        cboZona.DisplayMember = "NombreCorto"
-        cboZona.ValueMember = "Empresa"
-        cboZona.DataSource = CargarZonas()
+        MuestraZonas(cboZona)
         txtProveedor.Text = ""
         dtpDe.Value = Today
         dtpA.Value = Today

@@ -8,9 +8,7 @@ Public Class usrConsultaPromociones
     ''' first, sets both dates to today, clears the merma mark and empties the grid and its total.
     ''' </summary>
     Public Sub Inicio()
-        cboZona.DisplayMember = "NombreCorto"
-        cboZona.ValueMember = "Empresa"
-        cboZona.DataSource = CargarZonas()
+        MuestraZonas(cboZona)
         Dim Tipos As DataTable = CargarContactoPromocion()
         Tipos.Rows.InsertAt(Tipos.NewRow(), 0)
         Tipos.Rows(0).ItemArray = {0, "TODOS"}

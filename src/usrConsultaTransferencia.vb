@@ -8,9 +8,7 @@ Public Class usrConsultaTransferencia
     ''' and empties the grid and its total.
     ''' </summary>
     Public Sub Inicio()
-        cboZona.DisplayMember = "NombreCorto"
-        cboZona.ValueMember = "Empresa"
-        cboZona.DataSource = CargarZonas()
+        MuestraZonas(cboZona)
         cboEstatus.DisplayMember = "DESCRIPCION"
         cboEstatus.ValueMember = "Tipo"
         cboEstatus.DataSource = EstatusTraspasos()

@@ -8,9 +8,7 @@ Public Class usrExistenciaMinima
     ''' and empties the grid.
     ''' </summary>
     Public Sub Inicio()
-        cboZona.DisplayMember = "NombreCorto"
-        cboZona.ValueMember = "Empresa"
-        cboZona.DataSource = CargarZonas()
+        MuestraZonas(cboZona)
         chkMinimo.Checked = False
         dgvExistencias.DataSource = Nothing
     End Sub

@@ -15,9 +15,7 @@ Public Class usrNuevaCompra
         txtComprobante.Text = ""
         dtpComprobante.Value = Today
         nudCantidad.Value = 1
-        cboZona.DisplayMember = "NombreCorto"
-        cboZona.ValueMember = "Empresa"
-        cboZona.DataSource = CargarZonas()
+        MuestraZonas(cboZona)
     End Sub
 
     ''' <summary>

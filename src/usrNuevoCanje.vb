@@ -11,9 +11,7 @@ Public Class usrNuevoCanje
         txtTarjeta.Text = ""
         lblCliente.Text = ""
         nudCantidad.Value = 1
-        cboZona.DisplayMember = "NombreCorto"
-        cboZona.ValueMember = "Empresa"
-        cboZona.DataSource = CargarZonas()
+        MuestraZonas(cboZona)
         txtTarjeta.Select()
     End Sub
 

@@ -16,9 +16,7 @@ Public Class usrPromociones
         cboTipo.DisplayMember = "DESCRIPCION"
         cboTipo.ValueMember = "Tipo"
         cboTipo.DataSource = CargarContactoPromocion()
-        cboZona.DisplayMember = "NombreCorto"
-        cboZona.ValueMember = "Empresa"
-        cboZona.DataSource = CargarZonas()
+        MuestraZonas(cboZona)
     End Sub
 
     Private Sub cboZona_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboZona.SelectedIndexChanged

@@ -7,9 +7,7 @@ Public Class usrReporteMovimientos
     ''' sets both dates to today and empties the grid.
     ''' </summary>
     Public Sub Inicio()
-        cboZona.DisplayMember = "NombreCorto"
-        cboZona.ValueMember = "Empresa"
-        cboZona.DataSource = CargarZonas()
+        MuestraZonas(cboZona)
         cboTipo.DisplayMember = "DESCRIPCION"
         cboTipo.ValueMember = "Tipo"
         cboTipo.DataSource = CargarTiposMovimientos()

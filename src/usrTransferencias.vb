@@ -12,9 +12,7 @@ Public Class usrTransferencias
     Public Sub Inicio()
         txtComentarios.Text = ""
         nudCantidad.Value = 1
-        cboZona.DisplayMember = "NombreCorto"
-        cboZona.ValueMember = "Empresa"
-        cboZona.DataSource = CargarZonas()
+        MuestraZonas(cboZona)
     End Sub
 
     ''' <summary>
