@@ -22,7 +22,7 @@ Public Class CanjesTests
         Canjes.txtNombre.Text = Nombre
         Canjes.dtpDe.Value = De
         Boton("Consultar")
-        Return Canjes.dgvCanjes.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("FolioCanje").Value).ToArray()
+        Return Columna(Canjes.dgvCanjes, "FolioCanje")
     End Function
 
     Private Sub Canjea(ByVal Tarjeta As String, ByVal Producto As String, Optional ByVal Tipo As Integer = 0, Optional ByVal Cantidad As Integer = 1)

@@ -20,7 +20,7 @@ Public Class ClientesTests
         Clientes.txtTarjeta.Text = Tarjeta
         Clientes.txtNombre.Text = Nombre
         Clic(Control(Of Button)("btnConsultar"))
-        Return Clientes.dgvClientes.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Tarjeta").Value).ToArray()
+        Return Columna(Clientes.dgvClientes, "Tarjeta")
     End Function
 
     Private Sub Edita(ByVal Nombre As String)

@@ -30,13 +30,13 @@ Public Class ComprasTests
         Compras.txtProveedor.Text = Proveedor
         Compras.dtpDe.Value = De
         Boton("Consultar")
-        Return Compras.dgvCompras.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Compra").Value).ToArray()
+        Return Columna(Compras.dgvCompras, "Compra")
     End Function
 
     <Fact>
     Public Sub NuevaCompra_GuardaSusLineasSubeLaExistenciaImprimeYSeConsulta()
         ConDialogo(Of frmCatalogo)(Sub() Clic(Nueva.cmdProveedor), Sub(Dialogo)
-                                                                       Assert.Equal({"1", "2"}, Dialogo.dgvDatos.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("intProveedor").Value).ToArray())
+                                                                       Assert.Equal({"1", "2"}, Columna(Dialogo.dgvDatos, "intProveedor"))
                                                                        Dialogo.dgvDatos.CurrentCell = Dialogo.dgvDatos.Rows(1).Cells(0)
                                                                        Clic(Dialogo.cmdAceptar)
                                                                    End Sub)

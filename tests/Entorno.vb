@@ -48,6 +48,13 @@ Public MustInherit Class Entorno
         Clic(Control(Of Button)("btn" & Texto))
     End Sub
 
+    ''' <summary>
+    ''' The values of the grid's column, row by row.
+    ''' </summary>
+    Protected Shared Function Columna(ByVal Grid As DataGridView, ByVal Nombre As String) As Object()
+        Return Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(Nombre).Value).ToArray()
+    End Function
+
     Protected ReadOnly Property Mensaje As String
         Get
             Return Control(Of Label)("lblMensaje").Text

@@ -13,10 +13,6 @@ Public Class InventariosTests
         End Get
     End Property
 
-    Private Function Columna(ByVal Grid As DataGridView, ByVal Nombre As String) As Object()
-        Return Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(Nombre).Value).ToArray()
-    End Function
-
     <Fact>
     Public Sub Revision_AjustaLaDiferenciaContadaImprimeYSeVeEnLaBitacora()
         Abre()

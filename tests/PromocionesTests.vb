@@ -30,7 +30,7 @@ Public Class PromocionesTests
         Consulta.cboTipo.SelectedValue = CStr(Tipo)
         Consulta.chkMerma.Checked = Merma
         Boton("Consultar")
-        Return Consulta.dgvPromociones.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Promocion").Value).ToArray()
+        Return Columna(Consulta.dgvPromociones, "Promocion")
     End Function
 
     <Fact>

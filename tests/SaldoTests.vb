@@ -50,7 +50,7 @@ Public Class SaldoTests
     <Fact>
     Public Sub PorNombre_ElClienteElegidoMuestraSuSaldoYZona()
         BuscaPorNombre("maria", Sub(Dialogo)
-                                    Assert.Equal({"MARIA LOPEZ GARCIA", "MARIA FERNANDA RUIZ"}, Dialogo.dgvDatos.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Nombre").Value).ToArray())
+                                    Assert.Equal({"MARIA LOPEZ GARCIA", "MARIA FERNANDA RUIZ"}, Columna(Dialogo.dgvDatos, "Nombre"))
                                     Dialogo.dgvDatos.CurrentCell = Dialogo.dgvDatos.Rows(1).Cells(0)
                                     Clic(Dialogo.cmdAceptar)
                                 End Sub)
@@ -76,7 +76,7 @@ Public Class SaldoTests
         ConDialogo(Of frmCatalogo)(Sub() Clic(Saldo.lblPuntos), Sub(Dialogo)
                                                                     Dialogo.dtpDe.Value = #1/1/2000#
                                                                     Clic(Dialogo.cmdBuscar)
-                                                                    Assert.Equal({"600", "500", "400"}, Dialogo.dgvDatos.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("PUNTOS").Value).ToArray())
+                                                                    Assert.Equal({"600", "500", "400"}, Columna(Dialogo.dgvDatos, "PUNTOS"))
                                                                     Clic(Dialogo.cmdImprimir)
                                                                     Dialogo.Close()
                                                                 End Sub)

@@ -29,7 +29,7 @@ Public Class TransferenciasTests
         Consulta.dtpDesde.Value = Desde
         Consulta.cboEstatus.SelectedValue = CStr(Estatus)
         Boton("Consultar")
-        Return Consulta.dgvTraspasos.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Traspaso").Value).ToArray()
+        Return Columna(Consulta.dgvTraspasos, "Traspaso")
     End Function
 
     <Fact>
@@ -49,7 +49,7 @@ Public Class TransferenciasTests
         Assert.Equal(0, Nuevo.dgvDetalle.Rows.Count)
         Boton("Consultar")
         Assert.Equal({"1", "2"}, Busca("2", #11/1/2026#, 0))
-        Assert.Equal({"ENTREGADA (cajero)", "POR ENTREGAR"}, Consulta.dgvTraspasos.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Estatus").Value).ToArray())
+        Assert.Equal({"ENTREGADA (cajero)", "POR ENTREGAR"}, Columna(Consulta.dgvTraspasos, "Estatus"))
         Assert.Equal("Productos: 18", Consulta.lblTotal.Text)
         Assert.Equal({"2"}, Busca("2", #11/1/2026#, 1))
         Assert.Equal({"1"}, Busca("2", #11/1/2026#, 2))
