@@ -358,7 +358,7 @@ Public Class Servicio
     End Function
 
     Private Function ComoTrapaso(ByVal T As Traspaso, ByVal Cantidad As Integer, Optional ByVal Producto As Integer = 0) As clsTrapasos
-        Return New clsTrapasos With {.intTransferencia = T.Folio, .datfecha = T.Fecha, .intProducto = Producto, .strProducto = If(Producto = 0, "", D.Productos.First(Function(p) p.Producto = Producto).Nombre),
+        Return New clsTrapasos With {.intTransferencia = T.Folio, .datfecha = T.Fecha, .intProducto = Producto, .strProducto = If(Producto = 0, "", NombreProducto(Producto)),
             .intAlmacenDe = T.AlmacenDe, .strAlmacenDe = BuscaAlmacen(T.AlmacenDe).Nombre, .intAlmacenA = T.AlmacenA, .strAlmacenA = BuscaAlmacen(T.AlmacenA).Nombre, .intCantidad = Cantidad, .TotalProductos = Cantidad, .intActivo = 1,
             .Estatus = If(T.Recibio = 0, "POR ENTREGAR", "ENTREGADA"), .datFechaAlta = T.Fecha.ToString("dd-MM-yyyy HH:mm"), .strUsuarioAlta = NombreUsuario(T.Usuario), .strcomentarios = T.Comentarios,
             .intEntregada = If(T.Recibio = 0, 0, 1), .intUsuarioRecibido = T.Recibio, .strUsuarioRecibio = If(T.Recibio = 0, "", NombreUsuario(T.Recibio)), .FechaEntregada = T.FechaRecibido}
@@ -409,7 +409,7 @@ Public Class Servicio
     End Function
 
     Private Function ComoPromocion(ByVal P As Promocion, ByVal Cantidad As Integer, Optional ByVal Producto As Integer = 0) As clsPromociones
-        Return New clsPromociones With {.intPromocion = P.Folio, .datfecha = P.Fecha, .intAlmacen = P.Almacen, .strAlmacen = BuscaAlmacen(P.Almacen).Nombre, .intProducto = Producto, .strProducto = If(Producto = 0, "", D.Productos.First(Function(x) x.Producto = Producto).Nombre),
+        Return New clsPromociones With {.intPromocion = P.Folio, .datfecha = P.Fecha, .intAlmacen = P.Almacen, .strAlmacen = BuscaAlmacen(P.Almacen).Nombre, .intProducto = Producto, .strProducto = If(Producto = 0, "", NombreProducto(Producto)),
             .intCantidad = Cantidad, .intUsuario = P.Usuario, .strUsuario = NombreUsuario(P.Usuario), .strComentarios = P.Comentarios, .datFechaAlta = P.Fecha.ToString("dd-MM-yyyy HH:mm"),
             .strTipoPromocion = D.TiposPromocion.First(Function(t) t.Tipo = P.Tipo).Descripcion, .Merma = If(P.Merma, "SI", "NO")}
     End Function
@@ -493,6 +493,10 @@ Public Class Servicio
         Return D.Movimientos.Where(Function(m) m.Tipo = Tipo AndAlso m.Folio = Folio)
     End Function
 
+    Private Function NombreProducto(ByVal Producto As Integer) As String
+        Return D.Productos.First(Function(p) p.Producto = Producto).Nombre
+    End Function
+
     Private Function BuscaAlmacen(ByVal Almacen As Integer) As clsAlmacen
         Return D.Almacenes.First(Function(a) a.Almacen = Almacen)
     End Function
@@ -501,7 +505,7 @@ Public Class Servicio
     ''' A movement as the log shows it: names for the warehouse, type, product and user.
     ''' </summary>
     Private Function ABitacora(ByVal M As Movimiento) As clsBitacoraMovimientos
-        Return New clsBitacoraMovimientos With {.ALMACEN = BuscaAlmacen(M.Almacen).Nombre, .TIPO_MOVIMIENTO = D.TiposMovimientos.First(Function(t) t.Tipo = M.Tipo).Descripcion, .PRODUCTO = D.Productos.First(Function(p) p.Producto = M.Producto).Nombre, .CANTIDAD = M.Cantidad, .FECHA = M.Fecha, .USUARIO = NombreUsuario(M.Usuario), .COMENTARIOS = M.Comentarios, .numero_cliente = "", .cliente = "", .numero_canje = ""}
+        Return New clsBitacoraMovimientos With {.ALMACEN = BuscaAlmacen(M.Almacen).Nombre, .TIPO_MOVIMIENTO = D.TiposMovimientos.First(Function(t) t.Tipo = M.Tipo).Descripcion, .PRODUCTO = NombreProducto(M.Producto), .CANTIDAD = M.Cantidad, .FECHA = M.Fecha, .USUARIO = NombreUsuario(M.Usuario), .COMENTARIOS = M.Comentarios, .numero_cliente = "", .cliente = "", .numero_canje = ""}
     End Function
 
     ''' <summary>
