@@ -7,8 +7,8 @@ Module ModGlobal
 
     Public Config As New Configuracion
     ''' <summary>
-    ''' One proxy is shared by every caller. Any Url or Timeout set by the ValidaServicio routines
-    ''' applies to all later calls.
+    ''' One proxy is shared by every caller. Any Url or Timeout set by ValidaServicio applies to all
+    ''' later calls.
     ''' </summary>
     Public ws As New wsFidelidad.wsFidelidad
     Public ws_lanbeto As New wsLanbeto.wsLanbeTo
@@ -113,17 +113,17 @@ Module ModGlobal
 
     Public Sub ValidaServicioLanbeto()
         Try
-            ws.Url = "http://" & Servidores(0) & "/wsLanbeto/wsLanbeto.asmx"
-            ws.EstaActivo()
+            ws_lanbeto.Url = "http://" & Servidores(0) & "/wsLanbeto/wsLanbeto.asmx"
+            ws_lanbeto.EstaActivo()
         Catch ex As Exception
             Try
-                ws.Url = "http://" & Servidores(1) & "/wsLanbeto/wsLanbeto.asmx"
-                ws.EstaActivo()
+                ws_lanbeto.Url = "http://" & Servidores(1) & "/wsLanbeto/wsLanbeto.asmx"
+                ws_lanbeto.EstaActivo()
             Catch ex2 As Exception
                 Throw New Exception("No se pudo conectar con el servicio web Lanbeto")
             End Try
         End Try
-        ws.Timeout = 600000
+        ws_lanbeto.Timeout = 600000
     End Sub
 
     ''' <summary>
@@ -331,7 +331,7 @@ Module ModGlobal
             Return dt
 
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
     End Function
 

@@ -254,7 +254,7 @@ Public Class frmFidelidad
                 AddHandler NuevoCanje.Mensaje, AddressOf MuestraMensaje
                 AddHandler NuevoCanje.Imprime, AddressOf Imprime
             Else
-
+                AgregarOpcion(NuevoCanje, False, "", Nothing, Nothing, False)
             End If
             If Permiso4 = True Then
                 AgregarOpcion(Cliente, False, "", My.Resources.credit_card21, My.Resources.credit_card2, True)

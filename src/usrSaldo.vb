@@ -40,8 +40,7 @@ Public Class usrSaldo
         Dim cadena As String
         cadena = ws.FormatoLectura(Key)
         TextBox1.Text = cadena
-        ' ConsultarSaldo takes an Integer, so the string converts at the call, outside its Try;
-        ' the check keeps non-numeric reads from reaching it.
+        ' The check keeps non-numeric reads from reaching ConsultarSaldo.
         If IsNumeric(cadena) Then
             ConsultarSaldo(cadena)
         Else
@@ -56,7 +55,7 @@ Public Class usrSaldo
         lblZona.Text = ""
         TextBox1.Select()
     End Sub
-    Private Sub ConsultarSaldo(ByVal Cliente As Integer)
+    Private Sub ConsultarSaldo(ByVal Cliente As String)
         Try
             Dim Con As New wsFidelidad.clsCliente
             Con = ws.ObtenerCliente(Cliente, 0)

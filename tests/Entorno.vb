@@ -85,12 +85,13 @@ Public MustInherit Class Entorno
     End Sub
 
     ''' <summary>
-    ''' Runs Abrir, which shows a modal dialog, and drives that dialog with Usar once it is up.
+    ''' Runs Abrir, which shows a modal dialog (a message box too, with T as Form), and drives that
+    ''' dialog with Usar once it is up.
     ''' </summary>
     Protected Shared Sub ConDialogo(Of T As Form)(ByVal Abrir As Action, ByVal Usar As Action(Of T))
         Dim Reloj As New Timer With {.Interval = 50}
         AddHandler Reloj.Tick, Sub()
-                                   Dim Dialogo As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
+                                   Dim Dialogo As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible AndAlso f.Modal)
                                    If Dialogo Is Nothing Then Exit Sub
                                    Reloj.Stop()
                                    Usar(Dialogo)

@@ -21,6 +21,23 @@ Public Class InicioTests
     End Sub
 
     <Fact>
+    Public Sub SinPermisoDeRealizarCanje_LasOpcionesSiguientesAbrenSuPantalla()
+        Abre(TodosLosPermisos.Replace("Realiza Canje=True", "Realiza Canje=False"))
+        Clic(Control(Of Button)("opc3"))
+        Assert.Same(Control(Of usrClientes)("Clientes"), Control(Of Panel)("pnlContenido").Controls(0))
+        Assert.Equal({"Cancelar", "Consultar"}, Control(Of FlowLayoutPanel)("pnlBotones").Controls.Cast(Of Control).Select(Function(c) c.Text).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ValidarElServicioLanbeto_DejaAlProxyDeFidelidadEnSuServicio()
+        Abre()
+        Dim Url As String = ws.Url
+        ValidaServicioLanbeto()
+        Assert.Equal(Url, ws.Url)
+        Assert.EndsWith("/wsLanbeto/wsLanbeto.asmx", ws_lanbeto.Url)
+    End Sub
+
+    <Fact>
     Public Sub OtraVersionPublicada_CierraLaForma()
         Abre(Version:="2016.01.01")
         Assert.False(Forma.Visible)

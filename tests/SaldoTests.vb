@@ -28,6 +28,9 @@ Public Class SaldoTests
         Assert.Equal("No Existe el Cliente", Saldo.txtNombre.Text)
         Assert.Equal("0 ptos", Saldo.lblPuntos.Text)
         Assert.Equal("", Saldo.lblZona.Text)
+        Consulta("100001")
+        Consulta("1e10")
+        Assert.Equal("No Existe el Cliente", Saldo.txtNombre.Text)
     End Sub
 
     <Fact>
@@ -104,12 +107,17 @@ Public Class SaldoTests
     <Fact>
     Public Sub LectorSerial_ElDatoRecibidoEnSuHiloMuestraElSaldo()
         Dim Evento = CType(GetType(usr232).GetField("DatoRecibidoEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(RS232), usr232.DatoRecibidoEventHandler)
-        Dim Lectura As Threading.Tasks.Task = Threading.Tasks.Task.Run(Sub() Evento("100003"))
-        While Not Lectura.IsCompleted
-            Application.DoEvents()
-        End While
-        Assert.Equal("100003", Saldo.TextBox1.Text)
-        Assert.Equal("MARIA FERNANDA RUIZ", Saldo.txtNombre.Text)
-        Assert.Equal("75 ptos", Saldo.lblPuntos.Text)
+        For Each Dato As String In {"100003", "10?003"}
+            Dim Lectura As Threading.Tasks.Task = Threading.Tasks.Task.Run(Sub() Evento(Dato))
+            While Not Lectura.IsCompleted
+                Application.DoEvents()
+            End While
+            If Dato = "100003" Then
+                Assert.Equal("100003", Saldo.TextBox1.Text)
+                Assert.Equal("MARIA FERNANDA RUIZ", Saldo.txtNombre.Text)
+                Assert.Equal("75 ptos", Saldo.lblPuntos.Text)
+            End If
+        Next
+        Assert.Equal("No Existe el Cliente", Saldo.txtNombre.Text)
     End Sub
 End Class

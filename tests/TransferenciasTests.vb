@@ -80,5 +80,13 @@ Public Class TransferenciasTests
         Assert.Equal(3, Impreso.Length)
         Assert.Contains(vbTab & "GORRA BORDADA" & vbTab, Impreso(2))
         Assert.Same(Consulta, Control(Of Panel)("pnlContenido").Controls(0))
+        Servidor.Detener()
+        Dim Avisado As Boolean = False
+        ConDialogo(Of Form)(Sub() Boton("Consultar"), Sub(Aviso)
+                                                        Avisado = True
+                                                        Aviso.Close()
+                                                    End Sub)
+        Assert.True(Avisado)
+        Assert.Equal(0, Consulta.dgvTraspasos.Rows.Count)
     End Sub
 End Class
