@@ -166,8 +166,8 @@ Public Class frmFidelidad
         Me.Close()
     End Sub
     Private Sub frmPrincipal_Inicio() Handles Me.Inicio
-        ' An exception anywhere in this block ends setup at that point with no message, so options
-        ' not yet added stay missing.
+        ' An exception anywhere in this block ends setup at that point and shows its message, so
+        ' options not yet added stay missing.
         Try
             Icono = My.Resources.testimonials_32
             Titulo = "Fidelidad"
@@ -310,7 +310,7 @@ Public Class frmFidelidad
             End If
             EstadoInicio1()
         Catch ex As Exception
-
+            Mensaje(ex.Message)
         End Try
 
     End Sub

@@ -151,5 +151,6 @@ Public Class usrSaldo
         ' Print requests from the detail dialog are raised again as this control's Imprime event.
         AddHandler frmCat.Imprime, AddressOf Imprimir
         frmCat.ShowDialog()
+        frmCat.Dispose()
     End Sub
 End Class
