@@ -5,11 +5,15 @@ Public Class InicioTests
         Return Control(Of FlowLayoutPanel)("pnlOpciones").Controls.Cast(Of Control).Select(Function(c) c.Text).ToArray()
     End Function
 
+    Private Function BotonesVisibles() As String()
+        Return Control(Of FlowLayoutPanel)("pnlBotones").Controls.Cast(Of Control).Select(Function(c) c.Text).ToArray()
+    End Function
+
     <Fact>
     Public Sub ConTodosLosPermisos_MuestraLasOchoOpcionesYElSaldo()
         Abre()
         Assert.Equal({"Saldo", "Canje", "Cliente", "Compra", "Traspasos", "Promociones", "Inventarios-Ajustes", "Movimientos"}, OpcionesVisibles())
-        Assert.Equal({"Cancelar"}, Control(Of FlowLayoutPanel)("pnlBotones").Controls.Cast(Of Control).Select(Function(c) c.Text).ToArray())
+        Assert.Equal({"Cancelar"}, BotonesVisibles())
         Assert.Same(Control(Of usrSaldo)("Saldos"), Control(Of Panel)("pnlContenido").Controls(0))
         Assert.Equal("Fidelidad", Forma.Text)
     End Sub
@@ -25,7 +29,7 @@ Public Class InicioTests
         Abre(TodosLosPermisos.Replace("Realiza Canje=True", "Realiza Canje=False"))
         Clic(Control(Of Button)("opc3"))
         Assert.Same(Control(Of usrClientes)("Clientes"), Control(Of Panel)("pnlContenido").Controls(0))
-        Assert.Equal({"Cancelar", "Consultar"}, Control(Of FlowLayoutPanel)("pnlBotones").Controls.Cast(Of Control).Select(Function(c) c.Text).ToArray())
+        Assert.Equal({"Cancelar", "Consultar"}, BotonesVisibles())
     End Sub
 
     <Fact>

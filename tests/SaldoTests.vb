@@ -107,17 +107,17 @@ Public Class SaldoTests
     <Fact>
     Public Sub LectorSerial_ElDatoRecibidoEnSuHiloMuestraElSaldo()
         Dim Evento = CType(GetType(usr232).GetField("DatoRecibidoEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(RS232), usr232.DatoRecibidoEventHandler)
-        For Each Dato As String In {"100003", "10?003"}
-            Dim Lectura As Threading.Tasks.Task = Threading.Tasks.Task.Run(Sub() Evento(Dato))
-            While Not Lectura.IsCompleted
-                Application.DoEvents()
-            End While
-            If Dato = "100003" Then
-                Assert.Equal("100003", Saldo.TextBox1.Text)
-                Assert.Equal("MARIA FERNANDA RUIZ", Saldo.txtNombre.Text)
-                Assert.Equal("75 ptos", Saldo.lblPuntos.Text)
-            End If
-        Next
+        Dim Lee = Sub(Dato As String)
+                      Dim Lectura As Threading.Tasks.Task = Threading.Tasks.Task.Run(Sub() Evento(Dato))
+                      While Not Lectura.IsCompleted
+                          Application.DoEvents()
+                      End While
+                  End Sub
+        Lee("100003")
+        Assert.Equal("100003", Saldo.TextBox1.Text)
+        Assert.Equal("MARIA FERNANDA RUIZ", Saldo.txtNombre.Text)
+        Assert.Equal("75 ptos", Saldo.lblPuntos.Text)
+        Lee("10?003")
         Assert.Equal("No Existe el Cliente", Saldo.txtNombre.Text)
     End Sub
 End Class
