@@ -1961,4 +1961,57 @@ Namespace wsFidelidad
         End Property
     End Class
     
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://Galnodor.com.mx/Fidelidad")> _
+    Partial Public Class Plantilla
+    End Class
+
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://Galnodor.com.mx/Fidelidad")> _
+    Partial Public Class Categoria
+    End Class
+
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://Galnodor.com.mx/Fidelidad")> _
+    Partial Public Class Campaña
+    End Class
+
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://Galnodor.com.mx/Fidelidad")> _
+    Partial Public Class Repeticiones
+    End Class
+
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://Galnodor.com.mx/Fidelidad")> _
+    Partial Public Class clsCiudad
+        Public Property ID() As Integer
+        Public Property Nombre() As String
+        Public Property Estado() As Integer
+    End Class
+
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://Galnodor.com.mx/Fidelidad")> _
+    Partial Public Class clsProveedor
+        Public Property intProveedor() As Integer
+        Public Property intZona() As Integer
+        Public Property strProveedor() As String
+        Public Property strRFC() As String
+        Public Property strDireccion() As String
+        Public Property strNoInterior() As String
+        Public Property strNoExterior() As String
+        Public Property strColonia() As String
+        Public Property strMunicipio() As String
+        Public Property strEstado() As String
+        Public Property strTelefono() As String
+        Public Property strTelefono2() As String
+        Public Property intActivo() As Integer
+    End Class
+
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://Galnodor.com.mx/Fidelidad")> _
+    Partial Public Class clsTransacciones
+        Public Property Nocliente() As String
+        Public Property NomCompleto() As String
+        Public Property Nombre() As String
+        Public Property NOES() As Integer
+        Public Property FECHA() As Date
+        Public Property NOTRANSACC() As Integer
+        Public Property PESOS() As Decimal
+        Public Property LITROS() As Decimal
+        Public Property PUNTOS() As Integer
+    End Class
+
 End Namespace
