@@ -198,10 +198,10 @@ Module ModGlobal
             .Add("ID")
             .Add("Estado")
         End With
-        For Each Tipo As wsFidelidad.clsEstado In ws.ListaEstados()
+        For Each Estado As wsFidelidad.clsEstado In ws.ListaEstados()
             Dim Fila As DataRow = dt.NewRow
-            Fila(0) = Tipo.ID
-            Fila(1) = Tipo.Nombre
+            Fila(0) = Estado.ID
+            Fila(1) = Estado.Nombre
             dt.Rows.Add(Fila)
         Next
         Return dt
@@ -213,10 +213,10 @@ Module ModGlobal
             .Add("ID")
             .Add("Ciudad")
         End With
-        For Each Tipo As wsFidelidad.clsCiudad In ws.ListaCiudades(Estado)
+        For Each Ciudad As wsFidelidad.clsCiudad In ws.ListaCiudades(Estado)
             Dim Fila As DataRow = dt.NewRow
-            Fila(0) = Tipo.ID
-            Fila(1) = Tipo.Nombre
+            Fila(0) = Ciudad.ID
+            Fila(1) = Ciudad.Nombre
             dt.Rows.Add(Fila)
         Next
         Return dt
@@ -269,25 +269,25 @@ Module ModGlobal
                 .Add("FechaComprobante")
                 .Add("Referencia")
             End With
-            For Each Canje As wsFidelidad.clsCompras In ws.ObtenerCompras(zona, almacen, fi, ff, intProveedor)
+            For Each Compra As wsFidelidad.clsCompras In ws.ObtenerCompras(zona, almacen, fi, ff, intProveedor)
                 Dim Fila As DataRow = dt.NewRow
-                Fila(0) = Canje.Compra
-                Fila(1) = FormatNumber(Canje.suma_articulos, 2)
+                Fila(0) = Compra.Compra
+                Fila(1) = FormatNumber(Compra.suma_articulos, 2)
                 ' Accumulates the raw suma_articulos. Only the displayed cell is rounded to 2
                 ' decimals by FormatNumber.
-                suma_productos = suma_productos + Canje.suma_articulos
+                suma_productos = suma_productos + Compra.suma_articulos
                 ' Dates are stored as dd-MM-yyyy text. Sorting the Fecha column in a grid
                 ' therefore orders by day first, not chronologically.
-                Fila(2) = Canje.FechaCompra.ToString("dd-MM-yyyy")
-                Fila(3) = Canje.Proveedor
-                Fila(4) = Canje.FechaComprobante.ToString("dd-MM-yyyy")
-                Fila(5) = Canje.Comprobante
+                Fila(2) = Compra.FechaCompra.ToString("dd-MM-yyyy")
+                Fila(3) = Compra.Proveedor
+                Fila(4) = Compra.FechaComprobante.ToString("dd-MM-yyyy")
+                Fila(5) = Compra.Comprobante
                 dt.Rows.Add(Fila)
             Next
             Return dt
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Function
 
@@ -331,7 +331,7 @@ Module ModGlobal
             Return dt
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Function
 
@@ -345,14 +345,14 @@ Module ModGlobal
             .Add("EXISTENCIA")
             .Add("REVISION")
         End With
-        For Each myTras As wsFidelidad.clsExistenciasMinimas In ws.ObtenerExistenciasMinimas(intzona, intalmacen, Accion, intProducto, minimo)
+        For Each Existencia As wsFidelidad.clsExistenciasMinimas In ws.ObtenerExistenciasMinimas(intzona, intalmacen, Accion, intProducto, minimo)
             Dim Fila As DataRow = dt.NewRow
-            Fila(0) = myTras.intProducto
-            Fila(1) = myTras.Producto
-            Fila(2) = myTras.intAlmacen
-            Fila(3) = myTras.MinimoExistencia
-            Fila(4) = myTras.Existencia
-            Fila(5) = myTras.Existencia
+            Fila(0) = Existencia.intProducto
+            Fila(1) = Existencia.Producto
+            Fila(2) = Existencia.intAlmacen
+            Fila(3) = Existencia.MinimoExistencia
+            Fila(4) = Existencia.Existencia
+            Fila(5) = Existencia.Existencia
             dt.Rows.Add(Fila)
         Next
         Return dt
@@ -372,17 +372,17 @@ Module ModGlobal
             .Add("Merma")
             .Add("Usuario")
         End With
-        For Each myTras As wsFidelidad.clsPromociones In ws.ObtenerPromociones(intalmacen, fi, ff, tipo, intmerma)
+        For Each Promocion As wsFidelidad.clsPromociones In ws.ObtenerPromociones(intalmacen, fi, ff, tipo, intmerma)
             Dim Fila As DataRow = dt.NewRow
-            Fila(0) = myTras.intPromocion
-            Fila(1) = myTras.datfecha.ToString("dd-MM-yyyy")
-            Fila(2) = myTras.strAlmacen
-            Fila(3) = FormatNumber(myTras.intCantidad, 2)
-            Fila(4) = myTras.strTipoPromocion
-            Fila(5) = myTras.strComentarios
-            Fila(6) = myTras.Merma
-            Fila(7) = myTras.strUsuario
-            suma_productos = suma_productos + myTras.intCantidad
+            Fila(0) = Promocion.intPromocion
+            Fila(1) = Promocion.datfecha.ToString("dd-MM-yyyy")
+            Fila(2) = Promocion.strAlmacen
+            Fila(3) = FormatNumber(Promocion.intCantidad, 2)
+            Fila(4) = Promocion.strTipoPromocion
+            Fila(5) = Promocion.strComentarios
+            Fila(6) = Promocion.Merma
+            Fila(7) = Promocion.strUsuario
+            suma_productos = suma_productos + Promocion.intCantidad
             dt.Rows.Add(Fila)
         Next
         Return dt
@@ -406,17 +406,17 @@ Module ModGlobal
                 .Add("IMPORTE")
                 .Add("PUNTOS")
             End With
-            For Each myTras As wsFidelidad.clsBitacoraMovimientos In ws.ObtenerBitacora(intalmacen, fi, ff, intProducto, tipo_movimiento)
+            For Each Movimiento As wsFidelidad.clsBitacoraMovimientos In ws.ObtenerBitacora(intalmacen, fi, ff, intProducto, tipo_movimiento)
                 Dim Fila As DataRow = dt.NewRow
-                Fila(0) = myTras.ALMACEN
-                Fila(1) = myTras.FECHA.ToString("dd-MM-yyyy")
-                Fila(2) = myTras.numero_cliente
-                Fila(3) = myTras.cliente
-                Fila(4) = myTras.numero_canje
-                Fila(5) = myTras.PRODUCTO
-                Fila(6) = myTras.CANTIDAD
-                Fila(7) = myTras.importe
-                Fila(8) = myTras.puntos
+                Fila(0) = Movimiento.ALMACEN
+                Fila(1) = Movimiento.FECHA.ToString("dd-MM-yyyy")
+                Fila(2) = Movimiento.numero_cliente
+                Fila(3) = Movimiento.cliente
+                Fila(4) = Movimiento.numero_canje
+                Fila(5) = Movimiento.PRODUCTO
+                Fila(6) = Movimiento.CANTIDAD
+                Fila(7) = Movimiento.importe
+                Fila(8) = Movimiento.puntos
                 dt.Rows.Add(Fila)
             Next
         Else
@@ -430,15 +430,15 @@ Module ModGlobal
                 .Add("COMENTARIOS")
                 .Add("USUARIO")
             End With
-            For Each myTras As wsFidelidad.clsBitacoraMovimientos In ws.ObtenerBitacora(intalmacen, fi, ff, intProducto, tipo_movimiento)
+            For Each Movimiento As wsFidelidad.clsBitacoraMovimientos In ws.ObtenerBitacora(intalmacen, fi, ff, intProducto, tipo_movimiento)
                 Dim Fila As DataRow = dt.NewRow
-                Fila(0) = myTras.ALMACEN
-                Fila(1) = myTras.FECHA.ToString("dd-MM-yyyy")
-                Fila(2) = myTras.TIPO_MOVIMIENTO
-                Fila(3) = myTras.PRODUCTO
-                Fila(4) = FormatNumber(myTras.CANTIDAD, 2)
-                Fila(5) = myTras.COMENTARIOS
-                Fila(6) = myTras.USUARIO
+                Fila(0) = Movimiento.ALMACEN
+                Fila(1) = Movimiento.FECHA.ToString("dd-MM-yyyy")
+                Fila(2) = Movimiento.TIPO_MOVIMIENTO
+                Fila(3) = Movimiento.PRODUCTO
+                Fila(4) = FormatNumber(Movimiento.CANTIDAD, 2)
+                Fila(5) = Movimiento.COMENTARIOS
+                Fila(6) = Movimiento.USUARIO
                 dt.Rows.Add(Fila)
             Next
 
@@ -476,11 +476,11 @@ Module ModGlobal
     ''' passed so the lookup relies on zone and card alone.
     ''' </summary>
     Public Function DatoCliente(ByVal Zona As Integer, ByVal Tarjeta As Integer) As wsFidelidad.clsCliente
-        Dim dt As New wsFidelidad.clsCliente
+        Dim Resultado As New wsFidelidad.clsCliente
         For Each Cliente As wsFidelidad.clsCliente In ws.ListaClientes(Zona, Tarjeta, "", "1900-01-01", "1900-01-01")
-            dt = Cliente
+            Resultado = Cliente
         Next
-        Return dt
+        Return Resultado
     End Function
 
     ''' <summary>
@@ -534,8 +534,7 @@ Module ModGlobal
     End Sub
 
     Public Function DatosImprimir(ByVal NoCanje As Integer) As DataTable
-        Dim dt As New DataTable
-        dt = ConvertToDataTable(ws.ReporteCanje(NoCanje))
+        Dim dt As DataTable = ConvertToDataTable(ws.ReporteCanje(NoCanje))
         ' Report tables are looked up by name. Canje reports use dsDatos, the others DataSet1, so
         ' renaming one means changing the matching report.
         dt.TableName = "dsDatos"
@@ -543,8 +542,7 @@ Module ModGlobal
     End Function
 
     Public Function CompraImprimir(ByVal NoCompra As Integer) As DataTable
-        Dim dt As New DataTable
-        dt = ConvertToDataTable(ws.ReporteCompra(NoCompra))
+        Dim dt As DataTable = ConvertToDataTable(ws.ReporteCompra(NoCompra))
         dt.TableName = "DataSet1"
         Return dt
     End Function
@@ -552,38 +550,33 @@ Module ModGlobal
     Public Function TransaccionesImprimir(ByVal NoCliente As String, ByVal NoclienteFinal As String, ByVal Fecha_inicial As Date, ByVal Fecha_final As Date) As DataTable
 
 
-        Dim dt As New DataTable
-        dt = ConvertToDataTable(ws.ListaTransacciones(NoCliente, NoclienteFinal, Fecha_inicial, Fecha_final))
+        Dim dt As DataTable = ConvertToDataTable(ws.ListaTransacciones(NoCliente, NoclienteFinal, Fecha_inicial, Fecha_final))
         dt.TableName = "DataSet1"
         Return dt
     End Function
 
     Public Function TraspasoImprimir(ByVal Traspaso As Integer) As DataTable
-        Dim dt As New DataTable
-        dt = ConvertToDataTable(ws.ReporteTraspaso(Traspaso))
+        Dim dt As DataTable = ConvertToDataTable(ws.ReporteTraspaso(Traspaso))
         dt.TableName = "DataSet1"
         Return dt
     End Function
 
     Public Function PromocionesImprimir(ByVal Promocion As Integer) As DataTable
-        Dim dt As New DataTable
-        dt = ConvertToDataTable(ws.ReportePromocion(Promocion))
+        Dim dt As DataTable = ConvertToDataTable(ws.ReportePromocion(Promocion))
         dt.TableName = "DataSet1"
         Return dt
     End Function
 
     Public Function Bitacora(ByVal intalmacen As Integer, ByVal fi As Date, ByVal ff As Date, ByVal intProducto As Integer, ByVal tipo_movimiento As String) As DataTable
-        Dim dt As New DataTable
-        dt = ConvertToDataTable(ws.ObtenerBitacora(intalmacen, fi, ff, intProducto, tipo_movimiento))
+        Dim dt As DataTable = ConvertToDataTable(ws.ObtenerBitacora(intalmacen, fi, ff, intProducto, tipo_movimiento))
         dt.TableName = "DataSet1"
         Return dt
     End Function
 
     Public Function AjustesImprimir(ByVal fecha As Date, ByVal intalmacen As Integer) As DataTable
-        Dim dt As New DataTable
         ' The machine name is sent with the request, so the same date and warehouse can return
         ' different adjustments on different workstations.
-        dt = ConvertToDataTable(ws.ReporteAjuste(fecha, My.Computer.Name, intalmacen))
+        Dim dt As DataTable = ConvertToDataTable(ws.ReporteAjuste(fecha, My.Computer.Name, intalmacen))
         dt.TableName = "DataSet1"
         Return dt
     End Function
@@ -599,13 +592,13 @@ Module ModGlobal
             .Add("Almacen")
             .Add("Nombre")
         End With
-        For Each Canje As wsFidelidad.clsAlmacen In ws.ObtenerAlmacenes(zona, IDUsuario)
+        For Each Almacen As wsFidelidad.clsAlmacen In ws.ObtenerAlmacenes(zona, IDUsuario)
             ' Inactive warehouses are left out of the combo entirely, so a stored warehouse that
             ' was later deactivated cannot be selected here.
-            If Canje.Activo Then
+            If Almacen.Activo Then
                 Dim Fila As DataRow = dt.NewRow
-                Fila(0) = Canje.Almacen
-                Fila(1) = Canje.Nombre
+                Fila(0) = Almacen.Almacen
+                Fila(1) = Almacen.Nombre
                 dt.Rows.Add(Fila)
             End If
         Next
@@ -623,11 +616,11 @@ Module ModGlobal
             .Add("Almacen")
             .Add("Nombre")
         End With
-        For Each Canje As wsFidelidad.clsAlmacen In ws.ObtenerAlmacenesCentrales(zona, IDUsuario)
-            If Canje.Activo Then
+        For Each Almacen As wsFidelidad.clsAlmacen In ws.ObtenerAlmacenesCentrales(zona, IDUsuario)
+            If Almacen.Activo Then
                 Dim Fila As DataRow = dt.NewRow
-                Fila(0) = Canje.Almacen
-                Fila(1) = Canje.Nombre
+                Fila(0) = Almacen.Almacen
+                Fila(1) = Almacen.Nombre
                 dt.Rows.Add(Fila)
             End If
         Next
@@ -643,11 +636,11 @@ Module ModGlobal
             .Add("Almacen")
             .Add("Nombre")
         End With
-        For Each Canje As wsFidelidad.clsAlmacen In ws.ObtenerAlmacenesCentrales_Compras(zona, IDUsuario)
-            If Canje.Activo Then
+        For Each Almacen As wsFidelidad.clsAlmacen In ws.ObtenerAlmacenesCentrales_Compras(zona, IDUsuario)
+            If Almacen.Activo Then
                 Dim Fila As DataRow = dt.NewRow
-                Fila(0) = Canje.Almacen
-                Fila(1) = Canje.Nombre
+                Fila(0) = Almacen.Almacen
+                Fila(1) = Almacen.Nombre
                 dt.Rows.Add(Fila)
             End If
         Next
@@ -762,21 +755,21 @@ Module ModGlobal
         ' listaProveedores keeps all suppliers returned. dtProveedores shows only those with
         ' intActivo = 1, so the two are not index-aligned.
         listaProveedores = ws.ListaProveedor(intZona, strNombre, strRFC)
-        For Each Producto As wsFidelidad.clsProveedor In listaProveedores
-            If Producto.intActivo = 1 Then
+        For Each Proveedor As wsFidelidad.clsProveedor In listaProveedores
+            If Proveedor.intActivo = 1 Then
                 Dim Fila As DataRow = dtProveedores.NewRow
-                Fila("intProveedor") = Producto.intProveedor
-                Fila("intZona") = Producto.intZona
-                Fila("strProveedor") = Producto.strProveedor
-                Fila("strRFC") = Producto.strRFC
-                Fila("strDireccion") = Producto.strDireccion
-                Fila("strNoInterior") = Producto.strNoInterior
-                Fila("strNoExterior") = Producto.strNoExterior
-                Fila("strColonia") = Producto.strColonia
-                Fila("strMunicipio") = Producto.strMunicipio
-                Fila("strEstado") = Producto.strEstado
-                Fila("strTelefono") = Producto.strTelefono
-                Fila("strTelefono2") = Producto.strTelefono2
+                Fila("intProveedor") = Proveedor.intProveedor
+                Fila("intZona") = Proveedor.intZona
+                Fila("strProveedor") = Proveedor.strProveedor
+                Fila("strRFC") = Proveedor.strRFC
+                Fila("strDireccion") = Proveedor.strDireccion
+                Fila("strNoInterior") = Proveedor.strNoInterior
+                Fila("strNoExterior") = Proveedor.strNoExterior
+                Fila("strColonia") = Proveedor.strColonia
+                Fila("strMunicipio") = Proveedor.strMunicipio
+                Fila("strEstado") = Proveedor.strEstado
+                Fila("strTelefono") = Proveedor.strTelefono
+                Fila("strTelefono2") = Proveedor.strTelefono2
                 dtProveedores.Rows.Add(Fila)
             End If
         Next

@@ -14,12 +14,11 @@ Public Class usrSaldo
         Label2.Image = BuscaPuerto()
         ConsultaMaquinaUSB(My.Computer.Name)
         If TienePuerto Then
-            Dim ex As Exception
             Try
                 If RS232.IsOpen Then RS232.Close()
                 RS232.PortName = "COM8"
                 RS232.Open()
-            Catch ex
+            Catch ex As Exception
             End Try
         Else
             CtrLector.Iniciar(TextBox1)
@@ -37,8 +36,7 @@ Public Class usrSaldo
         ' case.
         If LectorUSB = False Then Exit Sub
 
-        Dim cadena As String
-        cadena = ws.FormatoLectura(Key)
+        Dim cadena As String = ws.FormatoLectura(Key)
         TextBox1.Text = cadena
         ' The check keeps non-numeric reads from reaching ConsultarSaldo.
         If IsNumeric(cadena) Then
@@ -57,8 +55,7 @@ Public Class usrSaldo
     End Sub
     Private Sub ConsultarSaldo(ByVal Cliente As String)
         Try
-            Dim Con As New wsFidelidad.clsCliente
-            Con = ws.ObtenerCliente(Cliente, 0)
+            Dim Con As wsFidelidad.clsCliente = ws.ObtenerCliente(Cliente, 0)
             SetText(Con.Nombre, lblNombre)
             SetText(Con.Nombre, txtNombre)
             SetText(Convert.ToInt32(Con.Saldo) & " ptos", lblPuntos)
@@ -76,8 +73,7 @@ Public Class usrSaldo
     Private Function ConsultaMaquinaUSB(ByVal Maquina As String)
         Dim bolLector As Boolean
         Try
-            Dim conMaquina As New wsFidelidad.clsMaquinaLector
-            conMaquina = ws.ObtieneMaquinaLector(Maquina, 0)
+            Dim conMaquina As wsFidelidad.clsMaquinaLector = ws.ObtieneMaquinaLector(Maquina, 0)
             bolLector = conMaquina.bolLectorUSB
             LectorUSB = bolLector
         Catch ex As Exception
@@ -93,7 +89,7 @@ Public Class usrSaldo
 
         Return bolLector
     End Function
-    Private Sub frmCatalogo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub usrSaldo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
     End Sub
     Public Sub RS232_DatoRecibido(ByVal Dato As String)
